@@ -1,0 +1,48 @@
+namespace TelvoVan.DotNetHelp
+{
+    using System;
+
+    internal static class common
+    {
+        internal static int GetItemIcon(string PubAuthor, bool AllowPub, bool Delete, bool WasPubed, int Type)
+        {
+            if (Type == 1)
+            {
+                return 0;
+            }
+            if (Type == 2)
+            {
+                return 1;
+            }
+            int icAll = 5;
+            int icOwn = 2;
+            int icPub = 8;
+            int icAdd = 0;
+            // Delete is applied after AllowPub and overrides it, so icAdd is 0, 1 or 2.
+            if (AllowPub)
+            {
+                icAdd = 1;
+            }
+            if (Delete)
+            {
+                icAdd = 2;
+            }
+            if (WasPubed)
+            {
+                // The name comparison ignores case. Example: published, matching author and Delete
+                // gives 5 + 2 = 7. A different author gives 2 + 2 = 4.
+                if (string.Compare(PubAuthor, "usernme", true) == 0)
+                {
+                    return (icAll + icAdd);
+                }
+                return (icOwn + icAdd);
+            }
+            // For unpublished items, Delete falls back to the plain icon, 8. AllowPub gives 9.
+            if (icAdd < 2)
+            {
+                return (icPub + icAdd);
+            }
+            return icPub;
+        }
+    }
+}
