@@ -1,7 +1,5 @@
 using System;
 using System.Windows.Forms;
-using Navigator;
-using Navigator.Common;
 using System.Windows.Forms.Design;
 using PublicLib.Properties;
 using TelvoVan.DotNetHelp;

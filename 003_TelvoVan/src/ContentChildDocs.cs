@@ -42,7 +42,7 @@ public class ContentChildDocs : HtmlBlockComponent
             txt += "<tr height='26'><td valign='top'><img src='"
                 + Application.StartupPath
                 + "\\Resources\\Img\\"
-                + common.GetItemIcon(row.PubAuthor, row.AllowPUB, row.Deleted, row.WasPubed, row.Type)
+                + Common.GetItemIcon(row.PubAuthor, row.AllowPUB, row.Deleted, row.WasPubed, row.Type)
                 + ".gif' alt='' '' border='0' ></img>&nbsp;</td><td  valign='top'><a href='MFHUIN:"
                 + row.ID.ToString()
                 + "'>"

@@ -2,6 +2,7 @@ using System;
 using System.Net;
 using System.Windows.Forms;
 using TelvoVan.DotNetHelp;
+using DSLocalTableAdapters = TelvoVan.DotNetHelp.DSLocalTableAdapters;
 
 public class ContentTop10 : HtmlBlockComponent
 {

@@ -1,7 +1,5 @@
 using PublicLib.Properties;
 using System.Windows.Forms;
-using Navigator.Plugin;
-using Navigator.Common;
 using TelvoVan.DotNetHelp;
 
 namespace PublicLib.CommonAddIns
