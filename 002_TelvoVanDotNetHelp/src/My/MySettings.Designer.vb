@@ -45,8 +45,7 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Base23.mdb;Persist Secur"& _ 
-            "ity Info=True"),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/Base23.db"),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString)>  _
         Public ReadOnly Property Base23ConnectionString1() As String
             Get
