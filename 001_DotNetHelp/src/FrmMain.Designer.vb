@@ -252,7 +252,6 @@ Partial Class FrmMain
         Me.BSDMain.DataMember = "Documents"
         Me.BSDMain.DataSource = Me.DSLocal
         Me.BSDMain.Filter = "type=3 and deleted=false"
-        Me.BSDMain.Sort = "Name"
         '
         'DSLocal
         '
@@ -301,7 +300,6 @@ Partial Class FrmMain
         Me.BSFinder.DataMember = "Documents"
         Me.BSFinder.DataSource = Me.DSLocal
         Me.BSFinder.Filter = "Name='dfgd' and deleted=false"
-        Me.BSFinder.Sort = "name asc"
         '
         'Panel2
         '
@@ -952,6 +950,8 @@ Partial Class FrmMain
         CType(Me.BSDocTypes, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BSKeywords, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BSDocument, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.BSDMain.Sort = "Name"
+        Me.BSFinder.Sort = "Name asc"
         Me.MainMenu.ResumeLayout(False)
         Me.MainMenu.PerformLayout()
         Me.TBMain.ResumeLayout(False)

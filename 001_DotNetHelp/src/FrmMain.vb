@@ -259,7 +259,7 @@ Public Class FrmMain
         DhtmlEdt.Visible = False
         SetBrowseMode(True)
         SaveChanges()
-        Dim frm As New TelvoVan.DotNetHelp.FrmPub(DSLocal)
+        Dim frm As New FrmPub(DSLocal)
         frm.ShowDialog()
         frm.Dispose()
         frm = Nothing
@@ -369,6 +369,8 @@ Public Class FrmMain
     ''' changes.
     ''' </summary>
     Private Sub BSDocument_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BSDocument.PositionChanged
+        ' Mono raises PositionChanged already in InitializeComponent, before FrmMain_Load made Jrnal.
+        If Jrnal Is Nothing Then Exit Sub
         SetBrowseMode(True)
 
         PrepareLangFilter()

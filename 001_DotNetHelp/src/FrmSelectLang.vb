@@ -13,6 +13,6 @@ Public Class FrmSelectLang
     End Sub
 
     Private Sub BtnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOK.Click
-
+        Me.DialogResult = DialogResult.OK
     End Sub
 End Class
