@@ -10,3 +10,5 @@ INSERT INTO Lang (ID, UpdateCode, Deleted, AllowPUB, WasPubed, Name) VALUES
  (X'977AB19FAAEA4D27816E8DBB538E867C', 0, 0, 0, 0, 'XML'),
  (X'4C2D5D8FAC814B0092B5097455605CF2', 0, 0, 0, 0, 'MS SQL'),
  (X'54DC66B92D9D45A7B221656DE76EF6A9', 0, 0, 0, 0, 'Visual Basic 6');
+INSERT INTO Documents (ID, Body, PubAuthor, DateCreate, DateModify, AllowPUB, UpdateCode, Type, Lang, Deleted, WasPubed, Name) VALUES
+ (X'5B0E3C1A7D2F4E8B9A6C1D2E3F405162', '<html><body><p>Локальная база справки. Создайте статью из шаблона или загрузите обновление.</p></body></html>', '', '2000-01-01 00:00:00', '2000-01-01 00:00:00', 0, 0, 3, ';Visual Basic.Net;', 0, 0, 'Добро пожаловать');

@@ -117,7 +117,7 @@ Namespace DSLocalTableAdapters
         Public Property ClearBeforeFill() As Boolean = true
 
         Public Overloads Overridable Function Fill(ByVal dataTable As DSLocal.AuthorsDataTable) As Integer
-            Return DSLocalBase.Fill(dataTable, Me.ClearBeforeFill, "SELECT DISTINCT PubAuthor FROM Documents WHERE Deleted = 0 ORDER BY PubAuthor")
+            Return DSLocalBase.Fill(dataTable, Me.ClearBeforeFill, "SELECT DISTINCT PubAuthor FROM Documents WHERE Deleted = 0 AND PubAuthor <> '' ORDER BY PubAuthor")
         End Function
     End Class
 

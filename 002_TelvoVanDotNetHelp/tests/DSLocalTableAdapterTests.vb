@@ -37,7 +37,7 @@ Public Class DSLocalTableAdapterTests
         Call New KeywordsListTableAdapter().Fill(ds2.KeywordsList)
         Call New AuthorsTableAdapter().Fill(ds2.Authors)
         Dim a2 = ds2.Documents.FindByID(a.ID)
-        Assert.Equal(1, ds2.Documents.Count)
+        Assert.Equal(2, ds2.Documents.Count)
         Assert.Equal("a2", a2.Name)
         Assert.True(a2.IsParentIDNull())
         Assert.Equal(Date.Today.AddDays(1), a2.DateModify)
