@@ -35,7 +35,7 @@ Public Class frmLostPWD
 
     Private Sub FrmLostPWD_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Drawn once, since the fixed dialog border keeps the size from changing.
-        Dim bmp As New Bitmap(Me.Width, Me.Height, PixelFormat.Format24bppRgb)
+        Dim bmp As New Bitmap(Me.Width, Me.Height, PixelFormat.Format32bppArgb)
         FillGradient(bmp, SystemColors.Window, SystemColors.Control, Drawing2D.LinearGradientMode.ForwardDiagonal)
         Me.BackgroundImage = bmp
     End Sub

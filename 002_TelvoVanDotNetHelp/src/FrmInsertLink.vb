@@ -34,8 +34,8 @@ Public Class FrmInsertLink
             ' An empty address starts on index 2, "file:".
             CBType.SelectedIndex = 2
         End If
-        BackgroundImage = New Bitmap(Width, Height, Imaging.PixelFormat.Format24bppRgb)
-        Dim bmp As New Bitmap(Width, Height, Imaging.PixelFormat.Format24bppRgb)
+        BackgroundImage = New Bitmap(Width, Height, Imaging.PixelFormat.Format32bppArgb)
+        Dim bmp As New Bitmap(Width, Height, Imaging.PixelFormat.Format32bppArgb)
         FillGradient(bmp, SystemColors.Window, SystemColors.Control, Drawing2D.LinearGradientMode.ForwardDiagonal)
         BackgroundImage = bmp
 

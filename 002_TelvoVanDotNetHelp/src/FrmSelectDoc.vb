@@ -45,7 +45,7 @@ Public Class FrmSelectDoc
 
         Content.ItemsImageList = GetCommonImageList()
         Show()
-        Dim bmp As New Bitmap(Width, Height, Imaging.PixelFormat.Format24bppRgb)
+        Dim bmp As New Bitmap(Width, Height, Imaging.PixelFormat.Format32bppArgb)
         FillGradient(bmp, SystemColors.Window, SystemColors.Control, Drawing2D.LinearGradientMode.ForwardDiagonal)
         BackgroundImage = bmp
         Content.Focus()
