@@ -38,7 +38,7 @@ Public Class FrmPub
         Text = Messages.PubWizard
 
         ' The gradient bitmap is sized to the form as it is at load time.
-        Dim bmp2 As New Bitmap(Width, Height, Imaging.PixelFormat.Format24bppRgb)
+        Dim bmp2 As New Bitmap(Width, Height, Imaging.PixelFormat.Format32bppArgb)
         FillGradient(bmp2, SystemColors.Window, SystemColors.Control, Drawing2D.LinearGradientMode.ForwardDiagonal)
         BackgroundImage = bmp2
     End Sub
@@ -162,7 +162,6 @@ Public Class FrmPub
             Application.DoEvents()
 
             For I As Integer = 0 To DRList.Length - 1
-                Dim DNHService As New dotNetHelpService.dotNetHelpService
                 Dim Fields() As dotNetHelpService.DataField = Nothing
                 ' Only non-null columns are sent, named by Caption rather than ColumnName. The
                 ' array grows one slot at a time, and a row whose columns are all null leaves

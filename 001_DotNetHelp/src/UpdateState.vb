@@ -37,8 +37,9 @@ Public Class UpdateState
     ''' The item becomes the entry of its key unless that key's entry is still executing.
     ''' </summary>
     Public Function AddMessage(ByVal key As String, ByVal text As String, ByVal stateText As String, ByVal type As msgType) As ListViewItem
-        Dim it As ListViewItem = LV.Items.Add(key, text, ImageKey(type))
-        it.SubItems.Add(stateText)
+        Dim it As New ListViewItem(New String() {text, stateText}, ImageKey(type), LV.Groups(If(type = msgType.Errors, "info", type.ToString.ToLower)))
+        it.Name = key
+        LV.Items.Add(it)
         If Not Entries.ContainsKey(key) OrElse Entries(key).ListView Is Nothing OrElse Not State.executing.Equals(Entries(key).Tag) Then
             Entries(key) = it
         End If

@@ -38,6 +38,7 @@ Public Class CDownloadManager
             .KeepAlive = True
             .Referer = Referer
             .UserAgent = "Mozilla/4.0 (compatible; MSIE 5.00; Windows 98)"
+            If useProxy Then .Proxy = New WebProxy(proxyHost & ":" & proxyPort, True)
         End With
 
         Me.m_httpResp = CType(Me.m_httpReq.GetResponse(), _
