@@ -241,7 +241,7 @@ Partial Class FrmMain
         Me.MfhContent1.DataSource = Me.BSDMain
         Me.MfhContent1.DisplayMember = "Name"
         resources.ApplyResources(Me.MfhContent1, "MfhContent1")
-        Me.MfhContent1.FilterVisible = False
+        Me.MfhContent1.FilterVisible = True
         Me.MfhContent1.ItemsImageList = Me.ILContent
         Me.MfhContent1.Name = "MfhContent1"
         Me.MfhContent1.SelectedIndex = -1
@@ -414,7 +414,7 @@ Partial Class FrmMain
         resources.ApplyResources(Me.LBSubDocs, "LBSubDocs")
         Me.LBSubDocs.FormattingEnabled = True
         Me.LBSubDocs.Name = "LBSubDocs"
-        Me.LBSubDocs.ValueMember = "UIN"
+        Me.LBSubDocs.ValueMember = "ID"
         '
         'BSSubDocs
         '
@@ -426,6 +426,7 @@ Partial Class FrmMain
         '
         resources.ApplyResources(Me.TSEditSubDocs, "TSEditSubDocs")
         Me.TSEditSubDocs.CanOverflow = False
+        Me.TSEditSubDocs.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton3, Me.ToolStripButton1})
         Me.TSEditSubDocs.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.TSEditSubDocs.Name = "TSEditSubDocs"
         Me.TSEditSubDocs.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
@@ -476,6 +477,7 @@ Partial Class FrmMain
         '
         resources.ApplyResources(Me.TSKeywords, "TSKeywords")
         Me.TSKeywords.CanOverflow = False
+        Me.TSKeywords.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton2, Me.ToolStripButton5, Me.ToolStripButton4})
         Me.TSKeywords.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.TSKeywords.Name = "TSKeywords"
         Me.TSKeywords.RenderMode = System.Windows.Forms.ToolStripRenderMode.System

@@ -68,6 +68,8 @@ Public Class Journal
         If CurStep >= 0 Then
             ButtonBackward.Enabled = CanBack()
             ButtonForward.Enabled = CanForward()
+            Me.MakeForwardMenu()
+            Me.MakePreviosMenu()
             ' The stored scroll offsets travel with the event so the viewer can restore its
             ' position.
             RaiseEvent JRNChange(Me.CurID, Hash.Item(CurStep).JRN_HLeft, Hash.Item(CurStep).JRN_HTop)
@@ -80,6 +82,8 @@ Public Class Journal
             CurStep -= steps
             ButtonBackward.Enabled = CanBack()
             ButtonForward.Enabled = CanForward()
+            Me.MakeForwardMenu()
+            Me.MakePreviosMenu()
             RaiseEvent JRNChange(Me.CurID, Hash.Item(CurStep).JRN_HLeft, Hash.Item(CurStep).JRN_HTop)
         End If
     End Sub
@@ -94,6 +98,8 @@ Public Class Journal
             CurStep += steps
             ButtonBackward.Enabled = CanBack()
             ButtonForward.Enabled = CanForward()
+            Me.MakeForwardMenu()
+            Me.MakePreviosMenu()
             RaiseEvent JRNChange(Me.CurID, Hash.Item(CurStep).JRN_HLeft, Hash.Item(CurStep).JRN_HTop)
         End If
     End Sub
@@ -141,7 +147,7 @@ Public Class Journal
     Public Sub MakeForwardMenu()
         Dim Count As Integer
         ButtonForward.DropDown.Items.Clear()
-        For J As Integer = CurStep To Hash.Count - 1 Step 1
+        For J As Integer = CurStep + 1 To Hash.Count - 1 Step 1
             ButtonForward.DropDown.Items.Add(Hash.Item(J).JRN_HTitle, Nothing, AddressOf MenuJournalForwardClick).Tag = Count
             Count += 1
             If Count > 6 Then Exit Sub
