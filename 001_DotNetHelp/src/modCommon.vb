@@ -52,13 +52,13 @@ Public Module modCommon
 
   Public ReadOnly Property TemplatesPath() As String
     Get
-      Return Application.StartupPath & "\Templates"
+      Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Templates")
     End Get
   End Property
 
   Public ReadOnly Property TemplatesPathAdmin() As String
     Get
-      Return Application.StartupPath & "\Templates\Admin"
+      Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Templates\Admin")
     End Get
   End Property
 
