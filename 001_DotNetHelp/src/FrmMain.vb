@@ -208,6 +208,8 @@ Public Class FrmMain
         DR.DateModify = Now
         DR.AllowPUB = False
         DR.Deleted = False
+        ' The empty language list that the editor's title block would write; GenerateFilter lists it.
+        DR.Lang = ";;"
         DR.PubAuthor = UserName
         DR.WasPubed = False
         DR.Type = Type
@@ -386,6 +388,7 @@ Public Class FrmMain
 
             ' The keyword list always follows the current document.
             BSKeywords.Filter = "deleted=false and DocumentID='" & DR.ID.ToString & "'"
+            BSSubDocs.Filter = "deleted=false and ParentID='" & DR.ID.ToString & "'"
 
             Try
 
@@ -568,6 +571,8 @@ Public Class FrmMain
         ' The count shown is that of the table of contents, and it replaces the BSDocument count
         ' set in Delete.
         STCount.Text = BSDMain.Count
+        ' The edit rights of the current document narrow what was enabled above.
+        CheckBrowse()
     End Sub
 
     Private Sub DhtmlEdt_LinkMouseOver(ByVal Link As String) Handles DhtmlEdt.LinkOver
