@@ -62,7 +62,7 @@ Public Class FrmActivate
             Case 2
                 PnlNewUser.Visible = (Not RBRegUser.Checked)
                 PnlRegUser.Visible = RBRegUser.Checked
-                LblCaption.Text = IIf(Not RBRegUser.Checked, My.Resources.Messages.RegistredUser, My.Resources.Messages.NewUser)
+                LblCaption.Text = IIf(RBRegUser.Checked, My.Resources.Messages.RegistredUser, My.Resources.Messages.NewUser)
 
 
             Case 3

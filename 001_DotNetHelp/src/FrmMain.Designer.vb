@@ -905,7 +905,7 @@ Partial Class FrmMain
         '
         'DocTypesTableAdapter1
         '
-        Me.DocTypesTableAdapter1.ClearBeforeFill = True
+        Me.DocTypesTableAdapter1.ClearBeforeFill = False
         '
         'LangTableAdapter1
         '

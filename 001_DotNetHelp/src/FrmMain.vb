@@ -273,11 +273,11 @@ Public Class FrmMain
 
         Dim mFilter As String = ""
         ' Quotes are doubled so the text stays inside the string literal of the expression. For
-        ' example, "abc" with both boxes checked gives "deleted=false and (Name like '*abc*' OR
+        ' example, "abc" with both boxes checked gives "deleted=false AND (Name like '*abc*' OR
         ' Body like '*abc*') AND (TYPE=2 or TYPE=3)".
         Dim SearchText As String = Replace(TxtSearchString.Text, "'", "''")
         If ChkSearchInTitle.Checked Then
-            mFilter = "deleted=false and (Name like '*" & SearchText & "*'"
+            mFilter = "(Name like '*" & SearchText & "*'"
         End If
         If ChkSearchInBody.Checked Then
             If Len(mFilter) > 0 Then
@@ -305,9 +305,9 @@ Public Class FrmMain
 
         ' Some inputs make the Filter assignment throw, and this is reported as an invalid search
         ' string. This happens with wildcard characters in the middle of the text, or with an
-        ' expression that starts with AND when both boxes are unchecked and no author is given.
+        ' expression with nothing between two ANDs when both boxes are unchecked and no author is given.
         Try
-            BSFinder.Filter = mFilter & " AND (TYPE=2 or TYPE=3)"
+            BSFinder.Filter = "deleted=false AND " & mFilter & " AND (TYPE=2 or TYPE=3)"
         Catch
             MsgBox(Messages.ErrorSearchString, MsgBoxStyle.Exclamation)
             TxtSearchString.Focus()
@@ -481,6 +481,8 @@ Public Class FrmMain
 
         KeywordsTableAdapter.Fill(DSLocal.Keywords)
 
+        ' DocTypes is merged by ID, not cleared first (ClearBeforeFill is off): an emptied list would
+        ' make the bound CBDoctype write an empty Type into the current article.
         DocTypesTableAdapter1.Fill(DSLocal.DocTypes)
         DhtmlEdt.UserLangs = TelvoVan.DotNetHelp.Common.UserLangs
         MoreThanOneDoc()

@@ -28,17 +28,6 @@ Public Class frmError
         Me.Close()
     End Sub
 
-    Private Sub frmError_FormClosing(ByVal sender As Object, _
-    ByVal e As System.Windows.Forms.FormClosingEventArgs) _
-    Handles Me.FormClosing
-
-        ' This runs on every close, whether by Send, Cancel or the title-bar button, so a checked
-        ' box ends the application even when nothing was sent.
-        If chkClose.Checked Then
-            Application.Exit()
-        End If
-    End Sub
-
     Private Sub frmError_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         pnlEmail.Visible = Not isAuth
 

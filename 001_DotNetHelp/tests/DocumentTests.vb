@@ -18,6 +18,7 @@ Public Class DocumentTests
         AppDomain.CurrentDomain.SetData("DataDirectory", dir)
         Microsoft.Win32.Registry.SetValue(Common.UserRegKey, "lang", "ru-RU")
         Common.UserLangs = ";Visual C#;"
+        modCommon.ContentVisible = True
         SignIn("ivan", True, "")
         Dim t As New DSLocal.DocumentsDataTable
         Doc(t, Pubed, "Опубликованная", "ivan", 3, ";Visual C#;", True)
@@ -213,6 +214,13 @@ Public Class DocumentTests
         b = Base()
         Assert.True(b.Documents.FindByID(Cat).IsParentIDNull And b.Keywords.Count = 1 And b.Keywords(0).Deleted And b.Keywords(0).AllowPUB)
         Assert.Equal(0, Field(Of ListBox)("LBKeywords").Items.Count)
+        ' Update's reload with the type box focused keeps the type of the article it then shows.
+        Run("MoveTo", Pubed)
+        cb.Focus()
+        Run("LoadBase")
+        lb.Focus()
+        Run("SaveChanges")
+        Assert.Equal(3, Base.Documents.FindByID(Current.ID).Type)
     End Sub
 
     <Fact>

@@ -11,7 +11,7 @@ Public Class MainWindowTests
     Private Const BF As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
     Private f As FrmMain
 
-    ''' <summary>A fresh base (the welcome article plus Альфа, Бета, Гамма) and user tester, signed in.</summary>
+    ''' <summary>A fresh base (the welcome article plus Альфа, Бета, Гамма and the deleted Дельта) and user tester, signed in.</summary>
     Public Sub New()
         Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "dnhm-" & Guid.NewGuid.ToString("N"))
         IO.Directory.CreateDirectory(dir)
@@ -21,11 +21,12 @@ Public Class MainWindowTests
         Common.UserLangs = ";Visual Basic.Net;"
         modCommon.UserName = "tester"
         modCommon.isAuth = True
+        modCommon.ContentVisible = True ' whatever an earlier run stored
         Dim t As New DSLocal.DocumentsDataTable
-        For Each d As String In {"Альфа|tester|<p>один</p>", "Бета|ivan|<pre>code</pre>", "Гамма|tester|<p>три</p>"}
+        For Each d As String In {"Альфа|tester|<p>один</p>", "Бета|ivan|<pre>code</pre>", "Гамма|tester|<p>три</p>", "Дельта|tester|<p>три</p>|deleted"}
             Dim v() As String = d.Split("|"c), r = t.NewDocumentsRow
             r.ID = Guid.NewGuid : r.Name = v(0) : r.PubAuthor = v(1) : r.Body = v(2) : r.Type = 3 : r.Lang = ";;"
-            r.Deleted = False : r.AllowPUB = False : r.WasPubed = False : r.DateCreate = Now : r.DateModify = Now
+            r.Deleted = v.Length > 3 : r.AllowPUB = False : r.WasPubed = False : r.DateCreate = Now : r.DateModify = Now
             t.Rows.Add(r)
         Next
         Call New DocumentsTableAdapter().Update(t)
@@ -81,7 +82,6 @@ Public Class MainWindowTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        modCommon.ContentVisible = True
         If f IsNot Nothing Then f.Dispose()
     End Sub
 
@@ -140,14 +140,19 @@ Public Class MainWindowTests
         Search()
         Dim go As Button = Ctl(f, "BtnSearch"), body As CheckBox = Ctl(f, "ChkSearchInBody")
         Ctl(f, "TxtSearchString").Text = "code"
-        Ctl(f, "CBPubAuthor").Text = ""
         go.PerformClick()
         Assert.Equal({"Бета"}, Names("MfCFinder"))
         body.Checked = False
         go.PerformClick()
         Assert.Empty(Names("MfCFinder"))
-        Ctl(f, "TxtSearchString").Text = ""
+        ' The author box starts empty, so the body alone finds tester's Гамма, and not the deleted Дельта.
+        CType(Ctl(f, "ChkSearchInTitle"), CheckBox).Checked = False
         body.Checked = True
+        Ctl(f, "TxtSearchString").Text = "три"
+        go.PerformClick()
+        Assert.Equal({"Гамма"}, Names("MfCFinder"))
+        Ctl(f, "TxtSearchString").Text = ""
+        CType(Ctl(f, "ChkSearchInTitle"), CheckBox).Checked = True
         Ctl(f, "CBPubAuthor").Text = "tester"
         go.PerformClick()
         Assert.Equal({"Альфа", "Гамма"}, Names("MfCFinder"))

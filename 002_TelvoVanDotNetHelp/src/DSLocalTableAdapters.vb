@@ -116,8 +116,9 @@ Namespace DSLocalTableAdapters
 
         Public Property ClearBeforeFill() As Boolean = true
 
+        ''' <summary>The named authors after an empty first choice, with which a search takes no author.</summary>
         Public Overloads Overridable Function Fill(ByVal dataTable As DSLocal.AuthorsDataTable) As Integer
-            Return DSLocalBase.Fill(dataTable, Me.ClearBeforeFill, "SELECT DISTINCT PubAuthor FROM Documents WHERE Deleted = 0 AND PubAuthor <> '' ORDER BY PubAuthor")
+            Return DSLocalBase.Fill(dataTable, Me.ClearBeforeFill, "SELECT '' AS PubAuthor UNION SELECT PubAuthor FROM Documents WHERE Deleted = 0 AND PubAuthor <> '' ORDER BY PubAuthor")
         End Function
     End Class
 

@@ -53,8 +53,8 @@ Public Class FrmSelectDoc
 
     Private Sub Content_FilterChanged(ByVal NewFilter As String) Handles Content.FilterChanged
         ' Quotes are doubled so a name like O'Neil stays inside the literal. The * wildcards match
-        ' the search text anywhere in the name.
-        BSDocs.Filter = " deleted=0 and (" & GenerateFilter() & ") and type=3" & _
+        ' the search text anywhere in the name. The types are those that Load lists.
+        BSDocs.Filter = " deleted=0 and " & IIf(NavOnly, "(Type=1 or Type=2)", "(" & GenerateFilter() & ") and type=3") & _
                         IIf(Len(NewFilter) > 0, " and name like '*" & Replace(NewFilter, "'", "''") & "*'", "")
 
     End Sub

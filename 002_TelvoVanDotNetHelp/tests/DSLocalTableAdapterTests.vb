@@ -45,7 +45,7 @@ Public Class DSLocalTableAdapterTests
         Assert.Equal(a.ID, ds2.Keywords(0).DocumentID)
         Assert.Equal(7, ds2.Lang.Count)
         Assert.Equal("Key.Full", Assert.IsType(Of DSLocal.KeywordsListRow)(Assert.Single(ds2.KeywordsList.Rows)).FullName)
-        Assert.Equal("ivan", Assert.IsType(Of DSLocal.AuthorsRow)(Assert.Single(ds2.Authors.Rows)).PubAuthor)
+        Assert.Equal({"", "ivan"}, ds2.Authors.Cast(Of DSLocal.AuthorsRow).Select(Function(x) x.PubAuthor))
     End Sub
 
     <Fact>

@@ -21,6 +21,10 @@ Namespace My
             Dim myDiag As New Global.DotNetHelp.frmError(e.Exception)
             ' Modal over the main window until the user closes it.
             myDiag.ShowDialog(Me.MainForm)
+            ' A ticked "Завершить приложение" ends the program however the dialog was closed. Exit runs
+            ' once the dialog is closed: from its own FormClosing it would raise that event again, and
+            ' the dialog's message loop would take the quit message.
+            If myDiag.chkClose.Checked Then Global.System.Windows.Forms.Application.Exit()
         End Sub
     End Class
 End Namespace
