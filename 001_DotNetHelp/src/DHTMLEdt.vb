@@ -96,8 +96,9 @@ Public Class DHTMLEdt
       cl.PropertyBag.EditBody = bodyValue
       ' The body text is kept in PropertyBag.EditBody, not in this markup. Every element here with
       ' an addin attribute is collected into cl once the document completes. The div with ID
-      ' "EditBody" is the one OnSelectChange treats as the editable area.
-      DHTML.DocumentText = "<html>" & headValue & "<body addin='PublicLib.Body'>" & _
+      ' "EditBody" is the one OnSelectChange treats as the editable area. An addin names the
+      ' assembly, then the full type name: Body is TelvoVan.DotNetHelp.Body.
+      DHTML.DocumentText = "<html>" & headValue & "<body addin='PublicLib.TelvoVan.DotNetHelp.Body'>" & _
                            "<span addin='PublicLib.ActiveTitle'></span><br>" & _
                            "<div ID='EditBody' addin='PublicLib.EditBody'></div></body></html>"
     End Set
@@ -239,11 +240,74 @@ Public Class DHTMLEdt
     If Len(command) = 0 Then Exit Sub
     Select Case command
       Case "InsertTable"
+        ' An empty 2x2 table is pasted at the caret.
+        Dim Doc As mshtml.HTMLDocument = CType(DHTML.Document.DomDocument, mshtml.HTMLDocument)
+        CType(Doc.selection.createRange, mshtml.IHTMLTxtRange).pasteHTML("<table border='1'><tr><td>&nbsp;</td><td>&nbsp;</td></tr><tr><td>&nbsp;</td><td>&nbsp;</td></tr></table>")
       Case "FindInPage"
+        Dim what As String = InputBox("Найти:", "Найти на странице")
+        If Len(what) = 0 Then Exit Select
+        Dim Doc As mshtml.HTMLDocument = CType(DHTML.Document.DomDocument, mshtml.HTMLDocument)
+        Dim rang As mshtml.IHTMLTxtRange = CType(Doc.selection.createRange, mshtml.IHTMLTxtRange)
+        ' The search runs from the end of the selection to the end of the page, so repeating the
+        ' command finds the next match.
+        rang.collapse(False)
+        If rang.findText(what) Then rang.select() Else MsgBox("Текст не найден")
       Case "SplitCells"
+        Dim td As mshtml.IHTMLElement = GetCellUnderCaret()
+        If td Is Nothing Then Exit Select
+        ' A new cell goes after this one; a spanned cell gives it one of its columns.
+        Dim cell As mshtml.IHTMLTableCell = CType(td, mshtml.IHTMLTableCell)
+        If cell.colSpan > 1 Then cell.colSpan -= 1
+        CType(td.parentElement, mshtml.IHTMLTableRow).insertCell(cell.cellIndex + 1)
       Case "MergeCells"
+        Dim td As mshtml.IHTMLElement = GetCellUnderCaret()
+        If td Is Nothing Then Exit Select
+        ' The next cell of the row is merged into this one: its content is appended, its columns
+        ' added to colSpan, and it is deleted.
+        Dim cell As mshtml.IHTMLTableCell = CType(td, mshtml.IHTMLTableCell)
+        Dim tr As mshtml.IHTMLTableRow = CType(td.parentElement, mshtml.IHTMLTableRow)
+        If cell.cellIndex + 1 >= tr.cells.length Then Exit Select
+        Dim nextTd As mshtml.IHTMLElement = CType(tr.cells.item(cell.cellIndex + 1, Nothing), mshtml.IHTMLElement)
+        td.innerHTML &= nextTd.innerHTML
+        cell.colSpan += CType(nextTd, mshtml.IHTMLTableCell).colSpan
+        tr.deleteCell(cell.cellIndex + 1)
       Case "InsertRow"
+        Dim td As mshtml.IHTMLElement = GetCellUnderCaret()
+        If td Is Nothing Then Exit Select
+        ' A row with as many cells goes after the caret's row. The table is the parent of the row's
+        ' TBODY, which MSHTML always adds.
+        Dim tr As mshtml.IHTMLTableRow = CType(td.parentElement, mshtml.IHTMLTableRow)
+        Dim table As mshtml.IHTMLTable = CType(td.parentElement.parentElement.parentElement, mshtml.IHTMLTable)
+        Dim newRow As mshtml.IHTMLTableRow = CType(table.insertRow(tr.rowIndex + 1), mshtml.IHTMLTableRow)
+        For i As Integer = 1 To tr.cells.length
+          newRow.insertCell()
+        Next
       Case "InsertColumn"
+        Dim td As mshtml.IHTMLElement = GetCellUnderCaret()
+        If td Is Nothing Then Exit Select
+        ' Every row gets a new cell after the caret's column (the table is found as in InsertRow).
+        Dim index As Integer = CType(td, mshtml.IHTMLTableCell).cellIndex + 1
+        Dim rows As mshtml.IHTMLElementCollection = CType(td.parentElement.parentElement.parentElement, mshtml.IHTMLTable).rows
+        For i As Integer = 0 To rows.length - 1
+          CType(rows.item(i, Nothing), mshtml.IHTMLTableRow).insertCell(index)
+        Next
+      Case "CreateLink"
+        Dim frm As New TelvoVan.DotNetHelp.FrmInsertLink
+        If frm.ShowDialog = DialogResult.OK Then
+          If Not frm.ReturnValue = Nothing Then
+            Dim Doc As mshtml.HTMLDocument = CType(DHTML.Document.DomDocument, mshtml.HTMLDocument)
+            Dim rang As mshtml.IHTMLTxtRange = CType(Doc.selection.createRange, mshtml.IHTMLTxtRange)
+            ' Web links use the address from FrmInsertLink. With text selected, the selection
+            ' becomes the link. Otherwise an anchor showing NameLink is inserted at the caret.
+            If Len(rang.text) > 0 Then
+              rang.execCommand("CreateLink", False, frm.ReturnValue)
+            Else
+              rang.pasteHTML("<a href='" & frm.ReturnValue & "'>" & frm.NameLink & "</a>")
+            End If
+          End If
+          frm.Dispose()
+          frm = Nothing
+        End If
       Case "Link"
         Dim frm As New TelvoVan.DotNetHelp.FrmSelectDoc
         If frm.ShowDialog = DialogResult.OK Then
@@ -264,10 +328,12 @@ Public Class DHTMLEdt
           frm = Nothing
         End If
       Case "InsertChildList"
-        cl.InsertElement("PublicLib.ContentChildDocs")
+        cl.Add(cl.InsertElement("PublicLib.ContentChildDocs"))
       Case "InsertNew10"
-        cl.InsertElement("PublicLib.ContentTop10")
+        cl.Add(cl.InsertElement("PublicLib.ContentTop10"))
       Case "DateAndTime"
+        Dim Doc As mshtml.HTMLDocument = CType(DHTML.Document.DomDocument, mshtml.HTMLDocument)
+        CType(Doc.selection.createRange, mshtml.IHTMLTxtRange).pasteHTML(Now.ToString)
       Case "HLine"
         DHTML.Document.ExecCommand("InsertHorizontalRule", False, Nothing)
       Case "PageSetup"   'Параметры страницы
@@ -334,8 +400,10 @@ Public Class DHTMLEdt
     DHTML.Document.ActiveElement.SetAttribute("classname", "")
   End Sub
   Private Sub DHTML_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles DHTML.DocumentCompleted
-    ' Clearing first makes cl hold only the addin elements of the document just loaded.
+    ' Clearing first makes cl hold only the addin elements of the document just loaded, and
+    ' InsertElement works on this new document.
     cl.Clear()
+    cl.Document = DHTML.Document
     For Each a As HtmlElement In DHTML.Document.All
       If Len(a.GetAttribute("addin")) > 0 Then
         cl.Add(a)
@@ -421,6 +489,16 @@ Public Class DHTMLEdt
     End Try
     RaiseEvent SelectedChanged()
   End Sub
+  ''' <summary>
+  ''' The table cell (TD) that holds the caret, or Nothing outside a table.
+  ''' </summary>
+  Private Function GetCellUnderCaret() As mshtml.IHTMLElement
+    Dim el As mshtml.IHTMLElement = GetElementUnderCaret()
+    Do Until el Is Nothing OrElse LCase(el.tagName) = "td"
+      el = el.parentElement
+    Loop
+    Return el
+  End Function
   Private Function GetElementUnderCaret() As mshtml.IHTMLElement
     Dim doc As mshtml.HTMLDocument = CType(DHTML.Document.DomDocument, mshtml.HTMLDocument)
     ' In browse mode the focused element stands in for the caret. Otherwise "None" and "Text"

@@ -15,6 +15,7 @@ public class ContentSeeAlso : HtmlBlockComponent
         if (elemEdit != null)
             elemEdit.SetAttribute("classname", state ? "" : "invisible");
         base.SetEditMode(state);
+        SetVis();
     }
 
     public override void Create()

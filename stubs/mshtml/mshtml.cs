@@ -46,6 +46,35 @@ namespace mshtml
         IHTMLElement parentElement();
         void pasteHTML(string html);
         bool execCommand(string cmdID, bool showUI, object value);
+        void collapse(bool Start = true);
+        bool findText(string String, int count = 1073741823, int Flags = 0);
+        void select();
+    }
+
+    public interface IHTMLElementCollection
+    {
+        int length { get; }
+        object item(object name, object index);
+    }
+
+    public interface IHTMLTableCell
+    {
+        int colSpan { get; set; }
+        int cellIndex { get; }
+    }
+
+    public interface IHTMLTableRow
+    {
+        int rowIndex { get; }
+        IHTMLElementCollection cells { get; }
+        object insertCell(int index = -1);
+        void deleteCell(int index = -1);
+    }
+
+    public interface IHTMLTable
+    {
+        IHTMLElementCollection rows { get; }
+        object insertRow(int index = -1);
     }
 
     public interface IHTMLControlRange
