@@ -138,7 +138,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub SearchByTitleBodyAndAuthor()
         Search()
-        Dim go As Button = Ctl(f, "BtnSearch"), body As CheckBox = Ctl(f, "ChkSearchInBody")
+        Dim go As Button = Ctl(f, "BtnSearch"), body As CheckBox = Ctl(f, "ChkSearchInBody"), title As CheckBox = Ctl(f, "ChkSearchInTitle")
         Ctl(f, "TxtSearchString").Text = "code"
         go.PerformClick()
         Assert.Equal({"Бета"}, Names("MfCFinder"))
@@ -146,13 +146,13 @@ Public Class MainWindowTests
         go.PerformClick()
         Assert.Empty(Names("MfCFinder"))
         ' The author box starts empty, so the body alone finds tester's Гамма, and not the deleted Дельта.
-        CType(Ctl(f, "ChkSearchInTitle"), CheckBox).Checked = False
+        title.Checked = False
         body.Checked = True
         Ctl(f, "TxtSearchString").Text = "три"
         go.PerformClick()
         Assert.Equal({"Гамма"}, Names("MfCFinder"))
         Ctl(f, "TxtSearchString").Text = ""
-        CType(Ctl(f, "ChkSearchInTitle"), CheckBox).Checked = True
+        title.Checked = True
         Ctl(f, "CBPubAuthor").Text = "tester"
         go.PerformClick()
         Assert.Equal({"Альфа", "Гамма"}, Names("MfCFinder"))
