@@ -123,7 +123,7 @@ public class ActiveTitle : HtmlBlockComponent
             return elTitle.InnerText;
 
         if (propertyName == "AllowPUB")
-            return (elAllowPub.GetAttribute("checked") == "True") ? "true" : "false";
+            return (elAllowPub.GetAttribute("checked") == "True") ? "True" : "False";
 
         // Adds back the outer ';' that WithoutPar removes, so "C#;XML" is saved as ";C#;XML;".
         if (propertyName == "Keywords")

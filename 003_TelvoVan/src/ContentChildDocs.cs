@@ -4,6 +4,7 @@ using System.Windows.Forms;
 using mshtml;
 using TelvoVan.DotNetHelp.DSLocalTableAdapters;
 using System.Data;
+using System.Net;
 
 public class ContentChildDocs : HtmlBlockComponent
 {
@@ -33,7 +34,6 @@ public class ContentChildDocs : HtmlBlockComponent
         DSLocal ds = new DSLocal();
         ChildFoldersTableAdapter ta1 = new ChildFoldersTableAdapter();
         ta1.Fill(ds.ChildFolders, Property.DocumentID);
-        txt += "<table class='Contentmenu' border='0' cellspacing='0' cellpadding='1'>";
 
         DataRow[] folders = ds.ChildFolders.Select(filter);
         for (int i = 0; i < folders.Length; i++)
@@ -46,7 +46,7 @@ public class ContentChildDocs : HtmlBlockComponent
                 + ".gif' alt='' '' border='0' ></img>&nbsp;</td><td  valign='top'><a href='MFHUIN:"
                 + row.ID.ToString()
                 + "'>"
-                + row.Name
+                + WebUtility.HtmlEncode(row.Name)
                 + "</a></td></tr>";
         }
 
@@ -61,12 +61,12 @@ public class ContentChildDocs : HtmlBlockComponent
                 + Application.StartupPath
                 + "\\Resources\\Img\\"
                 + Common.GetItemIcon(row.PubAuthor, row.AllowPUB, row.Deleted, row.WasPubed, row.Type)
-                + ".gif'</img>&nbsp;</td> <td><a href='MFHUIN:"
+                + ".gif'></img>&nbsp;</td> <td><a href='MFHUIN:"
                 + row.ID.ToString()
                 + "'> "
-                + row.Name 
+                + WebUtility.HtmlEncode(row.Name)
                 + "</a><br>автор: "
-                + row.PubAuthor
+                + WebUtility.HtmlEncode(row.PubAuthor)
                 + ", "
                 + row.DateModify.ToLongDateString()
                 + "</td></tr>";
@@ -74,7 +74,7 @@ public class ContentChildDocs : HtmlBlockComponent
 
         if (ds.ChildDocuments.Count == 0 && ds.ChildFolders.Count == 0)
         {
-            txt += "<tr><td>(Категория не содержит ни одной статьи)</tr></td>";
+            txt += "<tr><td>(Категория не содержит ни одной статьи)</td></tr>";
         }
 
         LinkedElement.InnerHtml = txt + "</table>";

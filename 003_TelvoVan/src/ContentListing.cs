@@ -91,6 +91,9 @@ public class ContentListing : HtmlBlockComponent
     /// </summary>
     void CopyBody(object sender, HtmlElementEventArgs e)
     {
+        // An empty listing has no text to copy, and SetText refuses one.
+        if (string.IsNullOrEmpty(listingBody.InnerText))
+            return;
         Clipboard.Clear();
         Clipboard.SetText(listingBody.InnerText, TextDataFormat.UnicodeText);
     }

@@ -32,7 +32,7 @@ public class ContentTop10 : HtmlBlockComponent
             // attribute without encoding.
             html +=
                 "<tr height='26'><td valign='top'><img src='" + Application.StartupPath + "\\Resources\\Img\\" + 
-                    Common.GetItemIcon(l.PubAuthor, l.AllowPUB, l.Deleted, l.WasPubed, l.Type) + ".gif'</img>&nbsp;</td> " +
+                    Common.GetItemIcon(l.PubAuthor, l.AllowPUB, l.Deleted, l.WasPubed, l.Type) + ".gif'></img>&nbsp;</td> " +
                 "<td><a href='MFHUIN:" + WebUtility.HtmlEncode(l.ID.ToString()) + "'> " + WebUtility.HtmlEncode(l.Name) + "</a><br>автор: " + WebUtility.HtmlEncode(l.PubAuthor) + ", " + WebUtility.HtmlEncode(l.DateModify.ToLongDateString()) + "</td></tr>";
         }
         // This replaces the DIV that Create wrote, so the table becomes the whole content of the

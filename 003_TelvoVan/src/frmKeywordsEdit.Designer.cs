@@ -221,7 +221,7 @@ public class frmKeywordsEdit : global::System.Windows.Forms.Form {
         this.TableLayoutPanel1.ColumnCount = 2;
         this.TableLayoutPanel1.ColumnStyles.Add(new global::System.Windows.Forms.ColumnStyle(global::System.Windows.Forms.SizeType.Percent, 50F));
         this.TableLayoutPanel1.ColumnStyles.Add(new global::System.Windows.Forms.ColumnStyle(global::System.Windows.Forms.SizeType.Percent, 50F));
-        this.TableLayoutPanel1.Controls.Add(this.Cancel_Button, 0, 0);
+        this.TableLayoutPanel1.Controls.Add(this.Cancel_Button, 1, 0);
         this.TableLayoutPanel1.Controls.Add(this.OK_Button, 0, 0);
         this.TableLayoutPanel1.Location = new global::System.Drawing.Point(273, 313);
         this.TableLayoutPanel1.Name = "TableLayoutPanel1";

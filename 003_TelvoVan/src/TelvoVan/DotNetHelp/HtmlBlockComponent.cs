@@ -170,10 +170,8 @@ namespace TelvoVan.DotNetHelp {
         }
         protected bool ElementContais(string ID)
         {
-            HtmlElementCollection elements = LinkedElement.All;
-            // GetElementsByName returns a collection, so this reads true even when no element has
-            // the name.
-            return !(elements.GetElementsByName(ID) == null);
+            // An element with this ID, found as GetSubElement finds it (KeywordsList asks for id='body').
+            return GetSubElement(ID) != null;
         }
         #region SaveProperty
         internal virtual string SaveProperty(string propertyName)
@@ -187,13 +185,11 @@ namespace TelvoVan.DotNetHelp {
         #region EVENT METHOD
         internal void LinkClicked(string link)
         {
-            // Throws NullReferenceException when nothing has subscribed to LinkExecute.
-            LinkExecute_event(link);
+            LinkExecute_event?.Invoke(link);
         }
         internal void LinkOver(string link)
         {
-            // Throws NullReferenceException when nothing has subscribed to LinkMouseOver.
-            LinkMouseOver_event(link);
+            LinkMouseOver_event?.Invoke(link);
         }
         #endregion
         #region FUNCTION

@@ -29,9 +29,10 @@ namespace TelvoVan.DotNetHelp
             }
             if (WasPubed)
             {
-                // The name comparison ignores case. Example: published, matching author and Delete
-                // gives 5 + 2 = 7. A different author gives 2 + 2 = 4.
-                if (string.Compare(PubAuthor, "usernme", true) == 0)
+                // The comparison with the user's name (userName in the registry) ignores case.
+                // Example: published, matching author and Delete gives 5 + 2 = 7. A different author
+                // gives 2 + 2 = 4.
+                if (string.Compare(PubAuthor, (string)Microsoft.Win32.Registry.GetValue(Common.UserRegKey, "userName", ""), true) == 0)
                 {
                     return (icAll + icAdd);
                 }
