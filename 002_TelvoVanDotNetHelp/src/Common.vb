@@ -104,6 +104,8 @@ Public Module Common
     xGraph.FillRectangle(xBrush, New Rectangle(0, 0, _
     xGraph.VisibleClipBounds.Width, xGraph.VisibleClipBounds.Height))
     xGraph.Flush()
+    xBrush.Dispose()
+    xGraph.Dispose()
     xGraph = Nothing
   End Sub
 

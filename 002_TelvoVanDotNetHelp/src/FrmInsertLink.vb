@@ -19,6 +19,10 @@ Public Class FrmInsertLink
         ' strips nothing and adds no prefix. It is filled before any SelectedIndex is set, because
         ' setting SelectedIndex raises CBType_SelectedIndexChanged, which reads Values.
         Values = New String() {"http:", "https:", "file:", "ftp:", "gopher:", "mailto:", "news:", "telnet:", "wais:", ""}
+        ' The background comes first: a known prefix below returns early.
+        Dim bmp As New Bitmap(Width, Height, Imaging.PixelFormat.Format32bppArgb)
+        FillGradient(bmp, SystemColors.Window, SystemColors.Control, Drawing2D.LinearGradientMode.ForwardDiagonal)
+        BackgroundImage = bmp
         If Len(TxtLink.Text) > 0 Then
             Dim i As Integer
             For i = 0 To Values.Length - 1
@@ -34,10 +38,6 @@ Public Class FrmInsertLink
             ' An empty address starts on index 2, "file:".
             CBType.SelectedIndex = 2
         End If
-        BackgroundImage = New Bitmap(Width, Height, Imaging.PixelFormat.Format32bppArgb)
-        Dim bmp As New Bitmap(Width, Height, Imaging.PixelFormat.Format32bppArgb)
-        FillGradient(bmp, SystemColors.Window, SystemColors.Control, Drawing2D.LinearGradientMode.ForwardDiagonal)
-        BackgroundImage = bmp
 
     End Sub
 

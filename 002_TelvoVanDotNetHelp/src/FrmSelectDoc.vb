@@ -52,10 +52,11 @@ Public Class FrmSelectDoc
     End Sub
 
     Private Sub Content_FilterChanged(ByVal NewFilter As String) Handles Content.FilterChanged
-        ' Quotes are doubled so a name like O'Neil stays inside the literal. The * wildcards match
-        ' the search text anywhere in the name. The types are those that Load lists.
+        ' Quotes are doubled so a name like O'Neil stays inside the literal, and *, %, [ and ] are
+        ' bracketed so they match themselves. The * wildcards match the search text anywhere in the
+        ' name. The types are those that Load lists.
         BSDocs.Filter = " deleted=0 and " & IIf(NavOnly, "(Type=1 or Type=2)", "(" & GenerateFilter() & ") and type=3") & _
-                        IIf(Len(NewFilter) > 0, " and name like '*" & Replace(NewFilter, "'", "''") & "*'", "")
+                        IIf(Len(NewFilter) > 0, " and name like '*" & Replace(System.Text.RegularExpressions.Regex.Replace(NewFilter, "[*%\[\]]", "[$0]"), "'", "''") & "*'", "")
 
     End Sub
 
@@ -74,7 +75,7 @@ Public Class FrmSelectDoc
         Return TxtName.Text
     End Function
     Public Function GetID() As String
-        Return TxtName.Text
+        Return ReturnValue.ToString
     End Function
 
 End Class

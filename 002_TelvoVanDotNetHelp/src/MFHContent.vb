@@ -39,9 +39,9 @@ Public Class MFHContent
 
         LB.Items(index).Text = DRV(Me.DisplayMember)
         ' Sub-item indexes 1 to 3 must match the order the columns are added in SetItemsCore.
-        LB.Items(index).SubItems(1).Text = DRV("PubAuthor")
-        LB.Items(index).SubItems(2).Text = DRV("DateCreate")
-        LB.Items(index).SubItems(3).Text = DRV("DateModify")
+        LB.Items(index).SubItems(1).Text = _PubAuthor
+        LB.Items(index).SubItems(2).Text = IIf(DRV("DateCreate") Is System.DBNull.Value, "", DRV("DateCreate"))
+        LB.Items(index).SubItems(3).Text = IIf(DRV("DateModify") Is System.DBNull.Value, "", DRV("DateModify"))
         LB.Items(index).ImageIndex = Common.GetItemIcon(_PubAuthor, AllowPub, Deleted, _WasPubed, vType)
     End Sub
 
@@ -78,9 +78,9 @@ Public Class MFHContent
 
                 NewItem.ImageIndex = Common.GetItemIcon(_PubAuthor, AllowPub, Deleted, _WasPubed, vType)
 
-                NewItem.SubItems.Add(CStr(DRV("PubAuthor")))
-                NewItem.SubItems.Add(CStr(DRV("DateCreate")))
-                NewItem.SubItems.Add(CStr(DRV("DateModify")))
+                NewItem.SubItems.Add(_PubAuthor)
+                NewItem.SubItems.Add(CStr(IIf(DRV("DateCreate") Is System.DBNull.Value, "", DRV("DateCreate"))))
+                NewItem.SubItems.Add(CStr(IIf(DRV("DateModify") Is System.DBNull.Value, "", DRV("DateModify"))))
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try

@@ -23,6 +23,8 @@ Public Class MFLine
         L = New Pen(vLineColor, Me.Height)
         L.DashStyle = vDashStyle
         G.DrawLine(L, 0, 0, Me.Width, 0)
+        L.Dispose()
+        G.Dispose()
     End Sub
 
     Public Property LineColor() As Color

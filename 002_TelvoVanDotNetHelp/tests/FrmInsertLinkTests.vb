@@ -13,6 +13,7 @@ Public Class FrmInsertLinkTests
     Public Sub KnownPrefixSelectsItsScheme()
         Using f = Shown("MAILTO:a@b.ru")
             Assert.Equal("mailto:", CType(f.Controls("CBType"), ComboBox).SelectedItem)
+            Assert.NotNull(f.BackgroundImage) ' the gradient, also for an address given
         End Using
     End Sub
 
