@@ -305,9 +305,9 @@ Public Class DHTMLEdt
               rang.pasteHTML("<a href='" & frm.ReturnValue & "'>" & frm.NameLink & "</a>")
             End If
           End If
-          frm.Dispose()
-          frm = Nothing
         End If
+        frm.Dispose()
+        frm = Nothing
       Case "Link"
         Dim frm As New TelvoVan.DotNetHelp.FrmSelectDoc
         If frm.ShowDialog = DialogResult.OK Then
@@ -324,9 +324,9 @@ Public Class DHTMLEdt
               rang.pasteHTML("<a href='MFHUIN:" & frm.ReturnValue.ToString & "'>" & frm.GetName & "</a>")
             End If
           End If
-          frm.Dispose()
-          frm = Nothing
         End If
+        frm.Dispose()
+        frm = Nothing
       Case "InsertChildList"
         cl.Add(cl.InsertElement("PublicLib.ContentChildDocs"))
       Case "InsertNew10"
@@ -520,7 +520,7 @@ Public Class DHTMLEdt
         Return cr.commonParentElement()
       End If
     End If
-    Return CType("", mshtml.IHTMLElement)
+    Return Nothing
   End Function
   Private Sub MICut_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MICut.Click
     Me.CMD("Cut")

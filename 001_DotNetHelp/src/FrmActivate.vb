@@ -105,15 +105,15 @@ Public Class FrmActivate
                 TxtPWD2.Text = Trim(TxtPWD2.Text)
                 TxtLogin.Text = Trim(TxtLogin.Text)
                 TxtFIO.Text = Trim(TxtFIO.Text)
+                TxtEMail.Text = Trim(TxtEMail.Text)
 
                 Application.DoEvents()
                 If Len(TxtFIO.Text) < 3 Then
                     ErrorProvider1.SetError(TxtFIO, My.Resources.Messages.FullNameRequared)
                     err = True
                 End If
-                ' IsMatch finds the pattern anywhere in the text, and the mail field is not
-                ' trimmed.
-                Dim r As Regex = New Regex("\w+([-+.]\w+)*@\w+([-.]\w+)*\.\w+([-.]\w+)*", RegexOptions.IgnoreCase)
+                ' The pattern is anchored, so the whole trimmed field must be one address.
+                Dim r As Regex = New Regex("^\w+([-+.]\w+)*@\w+([-.]\w+)*\.\w+([-.]\w+)*$", RegexOptions.IgnoreCase)
                 If Not r.IsMatch(TxtEMail.Text) Then
                     ErrorProvider1.SetError(TxtEMail, My.Resources.Messages.Incorrect & " E-Mail")
                     err = True
@@ -176,8 +176,8 @@ Public Class FrmActivate
 
 
     Private Sub TxtEMail_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtEMail.Validated
-        Dim r As Regex = New Regex("\w+([-+.]\w+)*@\w+([-.]\w+)*\.\w+([-.]\w+)*", RegexOptions.IgnoreCase)
-        If Not r.IsMatch(TxtEMail.Text) Then
+        Dim r As Regex = New Regex("^\w+([-+.]\w+)*@\w+([-.]\w+)*\.\w+([-.]\w+)*$", RegexOptions.IgnoreCase)
+        If Not r.IsMatch(Trim(TxtEMail.Text)) Then
             ErrorProvider1.SetError(TxtEMail, My.Resources.Messages.Incorrect & " E-Mail")
         Else
             ErrorProvider1.SetError(TxtEMail, "")

@@ -501,7 +501,7 @@ Public Class FrmMain
         Dim PA As String = ""
         If BSDocument.Position <> -1 Then
             Dim DR As TelvoVan.DotNetHelp.DSLocal.DocumentsRow = GetDocument()
-            PA = IIf(DR.IsPubAuthorNull, "", DR.PubAuthor)
+            PA = If(DR.IsPubAuthorNull, "", DR.PubAuthor)
             If isAdmin Then
                 PA = UserName
             End If
@@ -721,8 +721,10 @@ Public Class FrmMain
                 FrmSelectDoc = Nothing
             Case "RemoveSubDoc"
                 Dim newItem As TelvoVan.DotNetHelp.DSLocal.DocumentsRow = GetDocument(Me.LBSubDocs.SelectedValue)
-                newItem.SetParentIDNull()
-                newItem.AllowPUB = True
+                If Not newItem Is Nothing Then
+                    newItem.SetParentIDNull()
+                    newItem.AllowPUB = True
+                End If
             Case "AddKeyword"
                 Dim frm As New FrmKeyword("", "")
 
@@ -737,9 +739,11 @@ Public Class FrmMain
                 Dim newItem As TelvoVan.DotNetHelp.DSLocal.KeywordsRow = DSLocal.Keywords.FindByID(Me.LBKeywords.SelectedValue)
                 ' This is a soft delete. BSKeywords hides the row, and AllowPUB sends the deletion
                 ' on publish.
-                newItem.Deleted = True
-                newItem.AllowPUB = True
-                SaveChanges()
+                If Not newItem Is Nothing Then
+                    newItem.Deleted = True
+                    newItem.AllowPUB = True
+                    SaveChanges()
+                End If
             Case "EditKeyword"
                 Dim KW As TelvoVan.DotNetHelp.DSLocal.KeywordsRow = DSLocal.Keywords.FindByID(Me.LBKeywords.SelectedValue)
                 If Not KW Is Nothing Then

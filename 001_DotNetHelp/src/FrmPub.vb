@@ -306,7 +306,8 @@ Public Class FrmPub
         Else
             ' Progress is kept in percent, so 512000 of 1024000 bytes shows 50. The "# ##0" space
             ' is a literal, so 1536000 bytes shows "1 500" kb.
-            Progress.Value = CInt(Value / Maximum * 100)
+            ' An unknown length (0) leaves the bar as it is.
+            If Maximum > 0 Then Progress.Value = CInt(Value / Maximum * 100)
             LblProcess.Text = String.Format("Загрузка {0:# ##0} кб из {1:# ##0} кб", Value / 1024, Maximum / 1024)
         End If
     End Sub

@@ -37,7 +37,7 @@ Public Class Journal
         ' Adding after going back discards the forward entries. With 5 entries and CurStep 2,
         ' entries 3 and 4 are dropped and the new one becomes entry 3.
         Me.Remove()
-        Hash.Add(New JRN_Hash(NewID, NewTitle))
+        Hash.Add(New JRN_Hash(NewID, NewTitle) With {.JRN_HLeft = HScroll, .JRN_HTop = VScroll})
         CurStep = Hash.Count - 1
         ButtonBackward.Enabled = CanBack()
         ButtonForward.Enabled = CanForward()

@@ -56,6 +56,7 @@ Public Class CDownloadManager
         RaiseEvent StartDownloading(Me.m_FileLength)
         Me.m_InProgress = True
         thr.Start()
+        Return True
     End Function
 
     ''' <summary>
@@ -73,6 +74,8 @@ Public Class CDownloadManager
             w = stm.Read(buffer, 0, buffer.Length)
             Do Until w <= 0
                 RaiseEvent Progress(Current, Me.m_FileLength)
+                ' Without a length from the server the buffer grows with each block read.
+                If Current + w > Me.m_FileBytes.Length Then ReDim Preserve Me.m_FileBytes(Current + w - 1)
                 Array.Copy(buffer, 0, Me.m_FileBytes, Current, w)
                 Current += w
                 w = stm.Read(buffer, 0, buffer.Length)

@@ -36,7 +36,7 @@ Public Class cntUserLogin
                 Dim res As dotNetHelpService.AuthorizateResult = prxy.EndAuthorizate(r)
                 checkResult(res)
                 AuthorizateOK(res.userGuid)
-            Catch ex As resultException
+            Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Information)
                 RaiseEvent AuthError()
             End Try
@@ -76,6 +76,7 @@ Public Class cntUserLogin
                           ByVal country As String)
         If Len(FIO) < 1 Then
             RaiseEvent AuthError()
+            Exit Sub
         End If
         Application.DoEvents()
         ChkSaveMe.Checked = Save

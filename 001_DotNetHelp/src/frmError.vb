@@ -69,7 +69,8 @@ Public Class frmError
     ''' This recurses down the InnerException chain and stops at the first Nothing.
     ''' </summary>
     Private Sub TraceError(ByVal ex As Exception)
-        txtError.Text &= ex.ToString & vbCrLf
+        ' Each level writes only its own type, message and stack; ex.ToString would repeat the inner ones.
+        txtError.Text &= ex.GetType.ToString & ": " & ex.Message & vbCrLf & ex.StackTrace & vbCrLf
         If ex.InnerException IsNot Nothing Then TraceError(ex.InnerException)
     End Sub
 

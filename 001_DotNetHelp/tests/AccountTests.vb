@@ -79,6 +79,16 @@ Public Class AccountTests
                                 End Sub)
             Assert.Equal({"Неверное имя пользователя или пароль"}, msgs)
             Assert.Equal(DialogResult.None, f.DialogResult)
+            ' The service out of reach: the error is shown and the dialog stays.
+            Dim settings As Configuration.ApplicationSettingsBase = GetType(frmLogin).Assembly.GetType("DotNetHelp.My.MySettings").GetProperty("Default").GetValue(Nothing, Nothing)
+            Dim url As String = settings("VBHelp_localhost_Pub")
+            settings("VBHelp_localhost_Pub") = "http://127.0.0.1:9/Service.asmx"
+            msgs = MsgBoxes(Sub(m)
+                                Click(f, "OK_Button")
+                                Pump(Function() m.Count > 0)
+                            End Sub)
+            settings("VBHelp_localhost_Pub") = url
+            Assert.Equal(DialogResult.None, f.DialogResult)
             Fill(f, "TxtPWD", "secret1")
             Click(f, "OK_Button")
             Pump(Function() f.DialogResult = DialogResult.OK)

@@ -181,6 +181,9 @@ Public Class DocumentTests
         Run("MoveTo", Cat)
         Assert.Equal("True/False/False", rights("petr", True, ""))
         Assert.Equal("True/True/True", rights("admin", True, "admin"))
+        Current.SetPubAuthorNull() ' no author: nobody's but the admin's
+        Assert.Equal("False/False/False", rights("petr", True, ""))
+        Assert.Equal("True/True/True", rights("admin", True, "admin"))
     End Sub
 
     <Fact>
@@ -214,6 +217,9 @@ Public Class DocumentTests
         b = Base()
         Assert.True(b.Documents.FindByID(Cat).IsParentIDNull And b.Keywords.Count = 1 And b.Keywords(0).Deleted And b.Keywords(0).AllowPUB)
         Assert.Equal(0, Field(Of ListBox)("LBKeywords").Items.Count)
+        ' Remove with nothing selected does nothing.
+        Click("TSEditSubDocs", "ToolStripButton1")
+        Click("TSKeywords", "ToolStripButton4")
         ' Update's reload with the type box focused keeps the type of the article it then shows.
         Run("MoveTo", Pubed)
         cb.Focus()

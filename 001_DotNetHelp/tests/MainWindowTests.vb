@@ -214,12 +214,12 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub JournalRemoveCurrentGoesBack()
-        Dim j As New Journal(New ToolStripSplitButton, New ToolStripSplitButton), moved As New List(Of Guid), a As Guid = Guid.NewGuid
-        AddHandler j.JRNChange, Sub(id, h, v) moved.Add(id)
-        j.Add(a, "a") : j.Add(Guid.NewGuid, "b")
+        Dim j As New Journal(New ToolStripSplitButton, New ToolStripSplitButton), moved As New List(Of String), a As Guid = Guid.NewGuid
+        AddHandler j.JRNChange, Sub(id, h, v) moved.Add(id.ToString & ":" & h & ":" & v)
+        j.Add(a, "a", 3, 40) : j.Add(Guid.NewGuid, "b")
         j.RemoveCurrent()
         j.RemoveCurrent()
-        Assert.Equal({a}, moved)
+        Assert.Equal({a.ToString & ":3:40"}, moved) ' with the scroll offsets it was added with
         Assert.False(j.CanBack)
     End Sub
 

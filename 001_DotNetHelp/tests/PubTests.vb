@@ -27,7 +27,7 @@ Public Class PubTests
     End Function
 
     ''' <summary>A service on a free port: CheckAccess answers "", GetUpdatesTable answers path, GET serves pkg.</summary>
-    Private Function Fake(ByVal path As String, ByVal pkg As Byte()) As String
+    Private Function Fake(ByVal path As String, ByVal pkg As Byte(), Optional ByVal chunked As Boolean = False) As String
         Dim tl As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         tl.Start()
         Dim url As String = String.Format("http://127.0.0.1:{0}/", CType(tl.LocalEndpoint, Net.IPEndPoint).Port)
@@ -41,7 +41,7 @@ Public Class PubTests
                                               Dim op As String = If(c.Request.Headers("SOAPAction"), "").Trim(""""c).Split("/"c).Last
                                               Dim b As Byte() = If(op = "", pkg, Text.Encoding.UTF8.GetBytes(String.Format("<soap:Envelope xmlns:soap=""http://schemas.xmlsoap.org/soap/envelope/""><soap:Body><{0}Response xmlns=""http://telvovan.ru/""><{0}Result>{1}</{0}Result></{0}Response></soap:Body></soap:Envelope>", op, If(op = "CheckAccess", "", path))))
                                               c.Response.ContentType = "text/xml; charset=utf-8"
-                                              c.Response.ContentLength64 = b.Length
+                                              If op <> "" OrElse Not chunked Then c.Response.ContentLength64 = b.Length Else c.Response.SendChunked = True
                                               c.Response.OutputStream.Write(b, 0, b.Length)
                                               c.Response.Close()
                                           End While
@@ -81,6 +81,13 @@ Public Class PubTests
         Dim pkg As String = New dotNetHelpService.dotNetHelpService().GetUpdatesTable(0, 0, 0, modCommon.GetUserTicket)
         Dim lv = RunPub(New DSLocal, Fake(New Uri(New Uri(New dotNetHelpService.dotNetHelpService().Url), pkg).AbsoluteUri, Nothing))
         Assert.Contains("Загрузка обновлений:Нет связи с сервером", Log(lv))
+    End Sub
+
+    <Fact>
+    Public Sub PackageWithoutLengthIsMerged()
+        Dim svcUrl As New Uri(New dotNetHelpService.dotNetHelpService().Url)
+        Dim pkg As Byte() = New Net.WebClient().DownloadData(New Uri(svcUrl, New dotNetHelpService.dotNetHelpService().GetUpdatesTable(0, 0, 0, modCommon.GetUserTicket)))
+        Assert.Contains("Загрузка обновлений:Обновления загружены", Log(RunPub(New DSLocal, Fake("pkg.gz", pkg, True))))
     End Sub
 
     <Fact>

@@ -10,9 +10,11 @@ Namespace My
             'User settings upgrade
             Global.DotNetHelp.My.MySettings.Default.Upgrade()
             'Create registry key
-            If Global.DotNetHelp.My.Computer.Registry.CurrentUser.OpenSubKey("Software\TelvoVan\VBHelp20", False) Is Nothing Then
-                Global.DotNetHelp.My.Computer.Registry.CurrentUser.CreateSubKey("Software\TelvoVan\VBHelp20")
+            Dim key As Microsoft.Win32.RegistryKey = Global.DotNetHelp.My.Computer.Registry.CurrentUser.OpenSubKey("Software\TelvoVan\VBHelp20", False)
+            If key Is Nothing Then
+                key = Global.DotNetHelp.My.Computer.Registry.CurrentUser.CreateSubKey("Software\TelvoVan\VBHelp20")
             End If
+            key.Close()
         End Sub
 
         Private Sub MyApplication_UnhandledException(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
@@ -25,6 +27,7 @@ Namespace My
             ' once the dialog is closed: from its own FormClosing it would raise that event again, and
             ' the dialog's message loop would take the quit message.
             If myDiag.chkClose.Checked Then Global.System.Windows.Forms.Application.Exit()
+            myDiag.Dispose()
         End Sub
     End Class
 End Namespace
