@@ -1,6 +1,9 @@
 Imports TelvoVan.DotNetHelp
 Imports TelvoVan.DotNetHelp.DSLocalTableAdapters
 
+' The forms and the DataDirectory are shared by the whole process: one test at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class DSLocalTableAdapterTests
     Public Sub New()
         Dim tmp = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())

@@ -2,6 +2,9 @@ using System.Reflection;
 using TelvoVan.DotNetHelp;
 using Xunit;
 
+// The forms and the registry are shared by the whole process: one test at a time.
+[assembly: CollectionBehavior(DisableTestParallelization = true)]
+
 // Rules of the editor blocks that run without an HTML engine.
 public class BlockTests
 {
