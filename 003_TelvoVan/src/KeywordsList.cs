@@ -13,7 +13,7 @@ public class KeywordsList : HtmlBlockComponent
     {
         // Markup is written only when no "body" sub-element exists, so content already loaded into
         // the block is kept.
-        if (!base.ElementContais("body"))
+        if (!base.ElementContains("body"))
         {
             base.LinkedElement.InnerHtml = "<div id='body'  class='listingbody' >яяя</div>";
         }

@@ -168,7 +168,7 @@ namespace TelvoVan.DotNetHelp {
             }
             return null;
         }
-        protected bool ElementContais(string ID)
+        protected bool ElementContains(string ID)
         {
             // An element with this ID, found as GetSubElement finds it (KeywordsList asks for id='body').
             return GetSubElement(ID) != null;
