@@ -9,7 +9,7 @@ namespace TelvoVan.DotNetHelp {
     public class HtmlBlockComponent
     {
         internal PropertyBag m_prop = null;
-        internal bool prop_initialising = false;
+        internal bool prop_initialised = false;
         #region EVENT
         private LinkHandler LinkExecute_event = null;
         private LinkHandler LinkMouseOver_event = null;
@@ -31,17 +31,17 @@ namespace TelvoVan.DotNetHelp {
         #endregion
         #region CONTROLLER INIT
         /// <summary>
-        /// prop_initialising stays false while Create and the link wiring run and turns true only
+        /// prop_initialised stays false while Create and the link wiring run and turns true only
         /// afterwards, so code reading it can tell setup from later changes.
         /// </summary>
         internal void LinkToElement(HtmlElement element)
         {
-            prop_initialising = false;
+            prop_initialised = false;
             m_elem = element;
             m_document = m_elem.Document;
             Create();
             LinkToLinks();
-            prop_initialising = true;
+            prop_initialised = true;
         }
 
         protected void LinkToLinks()

@@ -168,14 +168,14 @@ namespace TelvoVan.DotNetHelp
         }
 
         /// <summary>
-        /// Returns the first non-null answer in Col order from a block whose prop_initialising is
+        /// Returns the first non-null answer in Col order from a block whose prop_initialised is
         /// set; Col must not be null.
         /// </summary>
         string saveProperty(string propertyName, string oldValue)
         {
             foreach (HtmlBlockComponent item in Col)
             {
-                if (item.prop_initialising)
+                if (item.prop_initialised)
                 {
                     string value = item.SaveProperty(propertyName);
                     if (value != null)
