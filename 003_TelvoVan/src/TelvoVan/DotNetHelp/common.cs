@@ -14,9 +14,9 @@ namespace TelvoVan.DotNetHelp
             {
                 return 1;
             }
-            int icAll = 5;
-            int icOwn = 2;
-            int icPub = 8;
+            int icOwn = 5;
+            int icOther = 2;
+            int icUnpub = 8;
             int icAdd = 0;
             // Delete is applied after AllowPub and overrides it, so icAdd is 0, 1 or 2.
             if (AllowPub)
@@ -34,16 +34,16 @@ namespace TelvoVan.DotNetHelp
                 // gives 2 + 2 = 4.
                 if (string.Compare(PubAuthor, (string)Microsoft.Win32.Registry.GetValue(Common.UserRegKey, "userName", ""), true) == 0)
                 {
-                    return (icAll + icAdd);
+                    return (icOwn + icAdd);
                 }
-                return (icOwn + icAdd);
+                return (icOther + icAdd);
             }
             // For unpublished items, Delete falls back to the plain icon, 8. AllowPub gives 9.
             if (icAdd < 2)
             {
-                return (icPub + icAdd);
+                return (icUnpub + icAdd);
             }
-            return icPub;
+            return icUnpub;
         }
     }
 }
