@@ -16,25 +16,25 @@ public class ContentCompar : TelvoVan.DotNetHelp.HtmlBlockComponent
 
     public override void Create()
     {
-        string camparOS = "";
-        string camparFramework = "";
-        string camparFrameworkCompact = "";
+        string comparOS = "";
+        string comparFramework = "";
+        string comparFrameworkCompact = "";
         // Current values are read before InnerHtml is rewritten, because the rewrite discards the
         // old spans and their text.
         this.elemOSValue = base.GetSubElement("OSValue");
         if (this.elemOSValue != null)
         {
-            camparOS = this.elemOSValue.InnerText;
+            comparOS = this.elemOSValue.InnerText;
         }
         this.elemFrameworkValue = base.GetSubElement("FrameworkValue");
         if (this.elemFrameworkValue != null)
         {
-            camparFramework = this.elemFrameworkValue.InnerText;
+            comparFramework = this.elemFrameworkValue.InnerText;
         }
         this.elemCompFrameworkValue = base.GetSubElement("FrameworkCompValue");
         if (this.elemCompFrameworkValue != null)
         {
-            camparFrameworkCompact = this.elemCompFrameworkValue.InnerText;
+            comparFrameworkCompact = this.elemCompFrameworkValue.InnerText;
         }
         string strFrag = "<strong>Совместимость:</strong> <span id='Edit'>(<a href='cmd:edit'>Правка</a>)</span><br><div class='ListParameters'><span id='OS'>&nbsp;&nbsp;&nbsp;<em>Операционные системы:</em> <span id='OSValue'></span><br></span><span id='Framework'>&nbsp;&nbsp;&nbsp;<em>.Net Framework:</em> <span id='FrameworkValue'></span><br></span><span id='FrameworkComp'>&nbsp;&nbsp;&nbsp;<em>.Net Compact Framework:</em> <span id='FrameworkCompValue'></span></span>&nbsp;</div>";
         base.LinkedElement.InnerHtml = strFrag;
@@ -50,9 +50,9 @@ public class ContentCompar : TelvoVan.DotNetHelp.HtmlBlockComponent
         this.elemOSValue = base.GetSubElement("OSValue");
         this.elemFrameworkValue = base.GetSubElement("FrameworkValue");
         this.elemCompFrameworkValue = base.GetSubElement("FrameworkCompValue");
-        this.elemOSValue.InnerText = camparOS;
-        this.elemFrameworkValue.InnerText = camparFramework;
-        this.elemCompFrameworkValue.InnerText = camparFrameworkCompact;
+        this.elemOSValue.InnerText = comparOS;
+        this.elemFrameworkValue.InnerText = comparFramework;
+        this.elemCompFrameworkValue.InnerText = comparFrameworkCompact;
         // The handler is attached only to the newly created Edit span, so each Create wires one
         // handler to fresh markup.
         this.elemEdit.Click += new HtmlElementEventHandler(this.elemEdit_Click);
@@ -61,17 +61,17 @@ public class ContentCompar : TelvoVan.DotNetHelp.HtmlBlockComponent
 
     private void elemEdit_Click(object sender, HtmlElementEventArgs e)
     {
-        PublicLib.CommonAddIns.frmCamparEdit frmCampar = new PublicLib.CommonAddIns.frmCamparEdit();
-        frmCampar.camparOS = this.elemOSValue.InnerText;
-        frmCampar.camparFrameworkCompact = this.elemCompFrameworkValue.InnerText;
-        frmCampar.camparFramework = this.elemFrameworkValue.InnerText;
+        PublicLib.CommonAddIns.frmComparEdit frmCompar = new PublicLib.CommonAddIns.frmComparEdit();
+        frmCompar.comparOS = this.elemOSValue.InnerText;
+        frmCompar.comparFrameworkCompact = this.elemCompFrameworkValue.InnerText;
+        frmCompar.comparFramework = this.elemFrameworkValue.InnerText;
         // Values are copied back only when the dialog returns OK; Cancel leaves the block
         // unchanged.
-        if (frmCampar.ShowDialog() == DialogResult.OK)
+        if (frmCompar.ShowDialog() == DialogResult.OK)
         {
-            this.elemOSValue.InnerText = frmCampar.camparOS;
-            this.elemCompFrameworkValue.InnerText = frmCampar.camparFrameworkCompact;
-            this.elemFrameworkValue.InnerText = frmCampar.camparFramework;
+            this.elemOSValue.InnerText = frmCompar.comparOS;
+            this.elemCompFrameworkValue.InnerText = frmCompar.comparFrameworkCompact;
+            this.elemFrameworkValue.InnerText = frmCompar.comparFramework;
             this.SetVis();
         }
     }

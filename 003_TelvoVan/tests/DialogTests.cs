@@ -28,17 +28,17 @@ public class DialogTests
     }
 
     [Fact]
-    public void CamparEdit_RoundTrip()
+    public void ComparEdit_RoundTrip()
     {
-        frmCamparEdit f = new frmCamparEdit();
-        f.camparOS = "Windows XP";
-        f.camparFramework = "2.0";
-        f.camparFrameworkCompact = "";
+        frmComparEdit f = new frmComparEdit();
+        f.comparOS = "Windows XP";
+        f.comparFramework = "2.0";
+        f.comparFrameworkCompact = "";
         f.Show();
         Ctl<TextBox>(f, "TBFrameworkCompact").Text = "1.0";
         Ctl<Button>(f, "OK_Button").PerformClick();
         Assert.Equal(DialogResult.OK, f.DialogResult);
-        Assert.Equal("Windows XP|2.0|1.0", f.camparOS + "|" + f.camparFramework + "|" + f.camparFrameworkCompact);
+        Assert.Equal("Windows XP|2.0|1.0", f.comparOS + "|" + f.comparFramework + "|" + f.comparFrameworkCompact);
         f.Close();
     }
 

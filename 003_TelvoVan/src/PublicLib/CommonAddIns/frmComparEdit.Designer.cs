@@ -1,6 +1,6 @@
 namespace PublicLib.CommonAddIns
 {
-    partial class frmCamparEdit
+    partial class frmComparEdit
     {
         internal System.Windows.Forms.Label Label1;
         internal System.Windows.Forms.Label Label2;
@@ -93,7 +93,7 @@ namespace PublicLib.CommonAddIns
             this.Cancel_Button.TabIndex = 4;
             this.Cancel_Button.Text = "Отмена";
             // 
-            // frmCamparEdit
+            // frmComparEdit
             // 
             this.AcceptButton = this.OK_Button;
             this.AutoScaleDimensions = new System.Drawing.SizeF(6F, 13F);
@@ -111,7 +111,7 @@ namespace PublicLib.CommonAddIns
             this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog;
             this.MaximizeBox = false;
             this.MinimizeBox = false;
-            this.Name = "frmCamparEdit";
+            this.Name = "frmComparEdit";
             this.ShowInTaskbar = false;
             this.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent;
             this.Text = "Совместимость";

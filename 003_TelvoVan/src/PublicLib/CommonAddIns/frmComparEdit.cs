@@ -2,26 +2,26 @@ using System.Windows.Forms;
 
 namespace PublicLib.CommonAddIns
 {
-    public partial class frmCamparEdit : Form
+    public partial class frmComparEdit : Form
     {
-        public frmCamparEdit()
+        public frmComparEdit()
         {
             InitializeComponent();
         }
 
-        public string camparOS
+        public string comparOS
         {
             get { return TBOS.Text; }
             set { TBOS.Text = value; }
         }
 
-        public string camparFramework
+        public string comparFramework
         {
             get { return TBFramework.Text; }
             set { TBFramework.Text = value; }
         }
 
-        public string camparFrameworkCompact
+        public string comparFrameworkCompact
         {
             get { return TBFrameworkCompact.Text; }
             set { TBFrameworkCompact.Text = value; }
