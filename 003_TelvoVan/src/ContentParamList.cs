@@ -60,7 +60,7 @@ public class ContentParamList : HtmlBlockComponent
                         LinkOver("");
             }
         }
-        catch (UnauthorizedAccessException ex)
+        catch (UnauthorizedAccessException)
         {
         }
         catch (Exception ex)

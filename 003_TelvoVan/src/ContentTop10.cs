@@ -74,7 +74,7 @@ public class ContentTop10 : HtmlBlockComponent
                         LinkOver("");
             }
         }
-        catch (UnauthorizedAccessException ex)
+        catch (UnauthorizedAccessException)
         {
         }
         catch (Exception ex)
