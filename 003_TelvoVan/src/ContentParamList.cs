@@ -42,7 +42,7 @@ public class ContentParamList : HtmlBlockComponent
     }
     internal override void link_MouseOver(object sender, HtmlElementEventArgs e)
     {
-        mshtml.IHTMLAnchorElement linl;
+        mshtml.IHTMLAnchorElement link;
         try
         {
 
@@ -50,12 +50,12 @@ public class ContentParamList : HtmlBlockComponent
             {
                 // Reads href from the MSHTML anchor; a sender that is not an anchor throws
                 // InvalidCastException, which the general catch rethrows.
-                linl = (mshtml.IHTMLAnchorElement)((HtmlElement)sender).DomElement;
+                link = (mshtml.IHTMLAnchorElement)((HtmlElement)sender).DomElement;
                 if (e.EventType == "mouseover")
-                    LinkOver(linl.href);
+                    LinkOver(link.href);
                 else
                     if (e.EventType == "mouseup")
-                        LinkClicked(linl.href);
+                        LinkClicked(link.href);
                     else
                         LinkOver("");
             }
