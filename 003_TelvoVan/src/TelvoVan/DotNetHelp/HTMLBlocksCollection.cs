@@ -77,7 +77,7 @@ namespace TelvoVan.DotNetHelp
             {
                 if (!m_inits.ContainsKey(element))
                 {
-                    string addinName = element.GetAttribute("addin").ToString();
+                    string addinName = element.GetAttribute("addin");
                     if (addinName.Length > 0)
                     {
                         string assemblyName = addinName.Substring(0, addinName.IndexOf("."));
