@@ -17,11 +17,11 @@ public class ContentChildDocs : HtmlBlockComponent
     private void Generate()
     {
         string txt = "<table class='Contentmenu' border='0' cellspacing='0' cellpadding='1'>";
-        string u = WithoutPar(Property.UserLangs);
-        string[] u1 = u.Split(new char[] { ';' });
+        string userLangs = WithoutPar(Property.UserLangs);
+        string[] langs = userLangs.Split(new char[] { ';' });
         string filter = "lang like ';;'";
 
-        foreach (string item in u1)
+        foreach (string item in langs)
         {
             if (item.Length == 0)
                 filter = "";
@@ -32,8 +32,8 @@ public class ContentChildDocs : HtmlBlockComponent
 
 
         DSLocal ds = new DSLocal();
-        ChildFoldersTableAdapter ta1 = new ChildFoldersTableAdapter();
-        ta1.Fill(ds.ChildFolders, Property.DocumentID);
+        ChildFoldersTableAdapter foldersAdapter = new ChildFoldersTableAdapter();
+        foldersAdapter.Fill(ds.ChildFolders, Property.DocumentID);
 
         DataRow[] folders = ds.ChildFolders.Select(filter);
         for (int i = 0; i < folders.Length; i++)
@@ -51,8 +51,8 @@ public class ContentChildDocs : HtmlBlockComponent
         }
 
 
-        ChildDocumentsTableAdapter ta = new ChildDocumentsTableAdapter();
-        ta.Fill(ds.ChildDocuments, Property.DocumentID);
+        ChildDocumentsTableAdapter docsAdapter = new ChildDocumentsTableAdapter();
+        docsAdapter.Fill(ds.ChildDocuments, Property.DocumentID);
         DSLocal.ChildDocumentsRow[] docs =
             (DSLocal.ChildDocumentsRow[])ds.ChildDocuments.Select(filter);
         foreach (DSLocal.ChildDocumentsRow row in docs)
