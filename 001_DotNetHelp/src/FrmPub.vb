@@ -1,5 +1,4 @@
 Imports TelvoVan.DotNetHelp.Common
-Imports PublicLib.PublicModules
 Imports TelvoVan.DotNetHelp
 Imports DotNetHelp.My.Resources
 
