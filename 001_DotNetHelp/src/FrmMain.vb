@@ -84,7 +84,7 @@ Public Class FrmMain
     End Sub
 
     Private Sub MIReg_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSMRegUser.Click
-        Authotizate()
+        Authorize()
         CheckBrowse()
     End Sub
 
@@ -172,7 +172,7 @@ Public Class FrmMain
     Private Sub Create(ByVal Patch As String, ByVal Template As String, ByVal Type As Short)
         If Not isAuth Then
             If MsgBox(OnlyUsers & vbCrLf & RegisterNow, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                If Not Authotizate() Then
+                If Not Authorize() Then
                     Exit Sub
                 End If
             Else

@@ -296,7 +296,7 @@ Public Class FrmPub
     End Sub
 
     Private Sub LnkReg_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LnkReg.LinkClicked
-        Authotizate()
+        Authorize()
     End Sub
 
     Private Sub Down_Progress(ByVal Value As Long, ByVal Maximum As Long) Handles Down.Progress

@@ -141,9 +141,9 @@ Public Module modCommon
   ''' <summary>
   ''' Runs the registration wizard; True when it ends with the user signed in.
   ''' </summary>
-  Public Function Authotizate() As Boolean
+  Public Function Authorize() As Boolean
     Dim frm As New FrmActivate
-    Authotizate = frm.ShowDialog() = DialogResult.OK And isAuth
+    Authorize = frm.ShowDialog() = DialogResult.OK And isAuth
     frm.Dispose()
   End Function
 
