@@ -42,7 +42,7 @@ Public Class Journal
         ButtonBackward.Enabled = CanBack()
         ButtonForward.Enabled = CanForward()
         Me.MakeForwardMenu()
-        Me.MakePreviosMenu()
+        Me.MakePreviousMenu()
     End Sub
 
     Public Sub Add(ByVal NewID As Guid, ByVal NewTitle As String)
@@ -69,7 +69,7 @@ Public Class Journal
             ButtonBackward.Enabled = CanBack()
             ButtonForward.Enabled = CanForward()
             Me.MakeForwardMenu()
-            Me.MakePreviosMenu()
+            Me.MakePreviousMenu()
             ' The stored scroll offsets travel with the event so the viewer can restore its
             ' position.
             RaiseEvent JRNChange(Me.CurID, Hash.Item(CurStep).JRN_HLeft, Hash.Item(CurStep).JRN_HTop)
@@ -83,7 +83,7 @@ Public Class Journal
             ButtonBackward.Enabled = CanBack()
             ButtonForward.Enabled = CanForward()
             Me.MakeForwardMenu()
-            Me.MakePreviosMenu()
+            Me.MakePreviousMenu()
             RaiseEvent JRNChange(Me.CurID, Hash.Item(CurStep).JRN_HLeft, Hash.Item(CurStep).JRN_HTop)
         End If
     End Sub
@@ -99,7 +99,7 @@ Public Class Journal
             ButtonBackward.Enabled = CanBack()
             ButtonForward.Enabled = CanForward()
             Me.MakeForwardMenu()
-            Me.MakePreviosMenu()
+            Me.MakePreviousMenu()
             RaiseEvent JRNChange(Me.CurID, Hash.Item(CurStep).JRN_HLeft, Hash.Item(CurStep).JRN_HTop)
         End If
     End Sub
@@ -132,7 +132,7 @@ Public Class Journal
         If CurStep < Hash.Count - 1 Then Return True
     End Function
 
-    Public Sub MakePreviosMenu()
+    Public Sub MakePreviousMenu()
         Dim Count As Integer
         ButtonBackward.DropDown.Items.Clear()
         ' Lists at most 7 earlier entries, nearest first. Item i is entry CurStep-1-i, so
