@@ -9,7 +9,7 @@ Public Class FrmActivate
 
     Private CurStep As Integer
 
-    Private Sub FrmPub_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmActivate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Tags must be set before ToStep(0), which reads the caption from the selected page's Tag.
         ' tp3 stays blank because RunStep sets its caption.
         tp1.Tag = My.Resources.Messages.ActivateWelcome
