@@ -247,11 +247,11 @@ Public Class DHTMLEdt
         Dim what As String = InputBox("Найти:", "Найти на странице")
         If Len(what) = 0 Then Exit Select
         Dim Doc As mshtml.HTMLDocument = CType(DHTML.Document.DomDocument, mshtml.HTMLDocument)
-        Dim rang As mshtml.IHTMLTxtRange = CType(Doc.selection.createRange, mshtml.IHTMLTxtRange)
+        Dim range As mshtml.IHTMLTxtRange = CType(Doc.selection.createRange, mshtml.IHTMLTxtRange)
         ' The search runs from the end of the selection to the end of the page, so repeating the
         ' command finds the next match.
-        rang.collapse(False)
-        If rang.findText(what) Then rang.select() Else MsgBox("Текст не найден")
+        range.collapse(False)
+        If range.findText(what) Then range.select() Else MsgBox("Текст не найден")
       Case "SplitCells"
         Dim td As mshtml.IHTMLElement = GetCellUnderCaret()
         If td Is Nothing Then Exit Select
@@ -296,13 +296,13 @@ Public Class DHTMLEdt
         If frm.ShowDialog = DialogResult.OK Then
           If Not frm.ReturnValue = Nothing Then
             Dim Doc As mshtml.HTMLDocument = CType(DHTML.Document.DomDocument, mshtml.HTMLDocument)
-            Dim rang As mshtml.IHTMLTxtRange = CType(Doc.selection.createRange, mshtml.IHTMLTxtRange)
+            Dim range As mshtml.IHTMLTxtRange = CType(Doc.selection.createRange, mshtml.IHTMLTxtRange)
             ' Web links use the address from FrmInsertLink. With text selected, the selection
             ' becomes the link. Otherwise an anchor showing NameLink is inserted at the caret.
-            If Len(rang.text) > 0 Then
-              rang.execCommand("CreateLink", False, frm.ReturnValue)
+            If Len(range.text) > 0 Then
+              range.execCommand("CreateLink", False, frm.ReturnValue)
             Else
-              rang.pasteHTML("<a href='" & frm.ReturnValue & "'>" & frm.NameLink & "</a>")
+              range.pasteHTML("<a href='" & frm.ReturnValue & "'>" & frm.NameLink & "</a>")
             End If
           End If
         End If
@@ -313,15 +313,15 @@ Public Class DHTMLEdt
         If frm.ShowDialog = DialogResult.OK Then
           If Not frm.ReturnValue = Nothing Then
             Dim Doc As mshtml.HTMLDocument = CType(DHTML.Document.DomDocument, mshtml.HTMLDocument)
-            Dim rang As mshtml.IHTMLTxtRange = CType(Doc.selection.createRange, mshtml.IHTMLTxtRange)
+            Dim range As mshtml.IHTMLTxtRange = CType(Doc.selection.createRange, mshtml.IHTMLTxtRange)
 
-            If Len(rang.text) > 0 Then
+            If Len(range.text) > 0 Then
               ' Links to other articles use the "MFHUIN:" prefix followed by the chosen
               ' ReturnValue. With text selected, the selection becomes the link. Otherwise an
               ' anchor showing frm.GetName is inserted at the caret.
-              rang.execCommand("CreateLink", False, "MFHUIN:" & frm.ReturnValue.ToString)
+              range.execCommand("CreateLink", False, "MFHUIN:" & frm.ReturnValue.ToString)
             Else
-              rang.pasteHTML("<a href='MFHUIN:" & frm.ReturnValue.ToString & "'>" & frm.GetName & "</a>")
+              range.pasteHTML("<a href='MFHUIN:" & frm.ReturnValue.ToString & "'>" & frm.GetName & "</a>")
             End If
           End If
         End If
