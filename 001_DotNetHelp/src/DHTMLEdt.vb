@@ -538,7 +538,7 @@ Public Class DHTMLEdt
     TBLinkMenu.HideDropDown()
     CMD(CType(e.ClickedItem.Tag, String))
   End Sub
-  Private Sub ToolStripSplitButton1_DropDownItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles TBActive.DropDownItemClicked
+  Private Sub TBActive_DropDownItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles TBActive.DropDownItemClicked
     CMD(CType(e.ClickedItem.Tag, String))
   End Sub
   Dim AllowNavigation As Boolean 'запрещает навигацию браузера по страницам (при нажатии кнопок на элементах)
