@@ -439,24 +439,24 @@ Public Class DHTMLEdt
     Try
       Dim Doc As mshtml.HTMLDocument = CType(DHTML.Document.DomDocument, mshtml.HTMLDocument)
 
-      TBBold.Checked = CType(Doc.queryCommandState("Bold"), Boolean)
+      TBBold.Checked = Doc.queryCommandState("Bold")
       TBBold.Enabled = IsEdit
 
-      TBItalic.Checked = CType(Doc.queryCommandState("Italic"), Boolean)
+      TBItalic.Checked = Doc.queryCommandState("Italic")
       TBItalic.Enabled = IsEdit
-      TBUnderline.Checked = CType(Doc.queryCommandState("Underline"), Boolean)
+      TBUnderline.Checked = Doc.queryCommandState("Underline")
       TBUnderline.Enabled = IsEdit
-      TBUndo.Enabled = CType(Doc.queryCommandEnabled("Undo"), Boolean)
-      TBRedo.Enabled = CType(Doc.queryCommandEnabled("Redo"), Boolean)
+      TBUndo.Enabled = Doc.queryCommandEnabled("Undo")
+      TBRedo.Enabled = Doc.queryCommandEnabled("Redo")
 
-      TbbListNum.Checked = CType(Doc.queryCommandState("InsertOrderedList"), Boolean)
+      TbbListNum.Checked = Doc.queryCommandState("InsertOrderedList")
       TbbListNum.Enabled = IsEdit
-      TbbListBul.Checked = CType(Doc.queryCommandState("InsertUnorderedList"), Boolean)
+      TbbListBul.Checked = Doc.queryCommandState("InsertUnorderedList")
       TbbListBul.Enabled = IsEdit
 
-      TBLink.Enabled = CType(Doc.queryCommandEnabled("CreateLink"), Boolean)
-      TBStatLink.Enabled = CType(Doc.queryCommandEnabled("CreateLink"), Boolean)
-      TBUnLink.Enabled = CType(Doc.queryCommandEnabled("Unlink"), Boolean)
+      TBLink.Enabled = Doc.queryCommandEnabled("CreateLink")
+      TBStatLink.Enabled = Doc.queryCommandEnabled("CreateLink")
+      TBUnLink.Enabled = Doc.queryCommandEnabled("Unlink")
       TBLinkMenu.Enabled = IsEdit
 
       el = GetElementUnderCaret()
@@ -507,7 +507,7 @@ Public Class DHTMLEdt
     If BrowseMode Then
       Return doc.activeElement
     Else
-      Dim ControlType As String = CType(doc.selection.type, String)
+      Dim ControlType As String = doc.selection.type
       If ControlType = "None" OrElse ControlType = "Text" Then
         Dim el As mshtml.IHTMLElement
         Dim tr As mshtml.IHTMLTxtRange = CType(doc.selection.createRange, mshtml.IHTMLTxtRange)
