@@ -509,11 +509,9 @@ Public Class DHTMLEdt
     Else
       Dim ControlType As String = doc.selection.type
       If ControlType = "None" OrElse ControlType = "Text" Then
-        Dim el As mshtml.IHTMLElement
         Dim tr As mshtml.IHTMLTxtRange = CType(doc.selection.createRange, mshtml.IHTMLTxtRange)
         If Not tr Is Nothing Then
-          el = tr.parentElement()
-          Return el
+          Return tr.parentElement()
         End If
       ElseIf ControlType = "Control" Then
         Dim cr As mshtml.IHTMLControlRange = CType(doc.selection.createRange, mshtml.IHTMLControlRange)
