@@ -169,7 +169,7 @@ Public Class FrmMain
     ''' The table of contents lists only type 3, and the search lists only types 2 and 3. Declining
     ''' registration or failing authorization returns before anything is saved.
     ''' </summary>
-    Private Sub Create(ByVal Patch As String, ByVal Template As String, ByVal Type As Short)
+    Private Sub Create(ByVal Folder As String, ByVal Template As String, ByVal Type As Short)
         If Not isAuth Then
             If MsgBox(OnlyUsers & vbCrLf & RegisterNow, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 If Not Authorize() Then
@@ -194,12 +194,12 @@ Public Class FrmMain
 
         DR.DateCreate = Now
 
-        Dim HtmText As String
-        HtmText = Patch & "\" & Template & ".htm"
-        If IO.File.Exists(HtmText) Then
+        Dim TemplateFile As String
+        TemplateFile = Folder & "\" & Template & ".htm"
+        If IO.File.Exists(TemplateFile) Then
             ' Without a byte order mark, the template is read as UTF-16. If the template file is
             ' missing, Body is left unset.
-            Dim stream As New IO.StreamReader(HtmText, New System.Text.UnicodeEncoding)
+            Dim stream As New IO.StreamReader(TemplateFile, New System.Text.UnicodeEncoding)
 
             DR.Body = stream.ReadToEnd()
             stream.Close()
