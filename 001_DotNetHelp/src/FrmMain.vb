@@ -579,14 +579,14 @@ Public Class FrmMain
 
     Private Sub DhtmlEdt_LinkMouseOver(ByVal Link As String) Handles DhtmlEdt.LinkOver
         Const mflUIN As String = "MFHUIN:"
-        Dim notused As String = ""
+        Dim LinkFragment As String = ""
         Const fragment As String = "#"
         ' The link is split at the last '#'. For example, "MFHUIN:<guid>#part" gives Link
-        ' "MFHUIN:<guid>" and notused "#part". A bare "#top" leaves Link empty and shows "#top".
+        ' "MFHUIN:<guid>" and LinkFragment "#part". A bare "#top" leaves Link empty and shows "#top".
         Dim a As Integer = InStrRev(Link, fragment)
 
         If a > 0 Then
-            notused = Link.Substring(a - 1)
+            LinkFragment = Link.Substring(a - 1)
             Link = Link.Substring(0, a - 1)
         End If
         If Len(Link) > 0 Then
@@ -600,7 +600,7 @@ Public Class FrmMain
                     Me.STStatus.Text = Messages.BrokenLink
                     Me.STStatus.Image = My.Resources.Resources.BrokenLink
                 Else
-                    Me.STStatus.Text = DR.Name & " " & notused
+                    Me.STStatus.Text = DR.Name & " " & LinkFragment
                     ' The icon is the file named by GetItemIcon, plus ".gif", under Resources\Img.
                     Me.STStatus.Image = New Bitmap(Application.StartupPath & "\Resources\Img\" & TelvoVan.DotNetHelp.Common.GetItemIcon(DR.PubAuthor, DR.AllowPUB, DR.Deleted, DR.WasPubed, DR.Type) & ".gif")
                 End If
@@ -622,8 +622,8 @@ Public Class FrmMain
                 Me.STStatus.Image = My.Resources.Resources.WebInsertHyperlinkHS
             End If
 
-        ElseIf Len(notused) > 0 Then
-            Me.STStatus.Text = notused
+        ElseIf Len(LinkFragment) > 0 Then
+            Me.STStatus.Text = LinkFragment
             Me.STStatus.Image = My.Resources.Resources.WebInsertHyperlinkHS
         Else
             Me.STStatus.Text = ""
