@@ -334,10 +334,10 @@ Public Class FrmPub
     Private Sub Down_StopDownloading(ByVal e As _
             CDownloadManager.TDownloadResult) Handles Down.StopDownloading
         If Progress.InvokeRequired Then
-            Dim DlgFind As New StopDownloadingHandler( _
+            Dim DlgStop As New StopDownloadingHandler( _
                 AddressOf Down_StopDownloading)
             ' передаём параметры делегату и нашей процедуре
-            Progress.Invoke(DlgFind, e)
+            Progress.Invoke(DlgStop, e)
         Else
 
             If e.Complete Then
