@@ -62,7 +62,7 @@ Public Class FrmActivate
             Case 2
                 PnlNewUser.Visible = (Not RBRegUser.Checked)
                 PnlRegUser.Visible = RBRegUser.Checked
-                LblCaption.Text = IIf(RBRegUser.Checked, My.Resources.Messages.RegistredUser, My.Resources.Messages.NewUser)
+                LblCaption.Text = IIf(RBRegUser.Checked, My.Resources.Messages.RegisteredUser, My.Resources.Messages.NewUser)
 
 
             Case 3
@@ -109,7 +109,7 @@ Public Class FrmActivate
 
                 Application.DoEvents()
                 If Len(TxtFIO.Text) < 3 Then
-                    ErrorProvider1.SetError(TxtFIO, My.Resources.Messages.FullNameRequared)
+                    ErrorProvider1.SetError(TxtFIO, My.Resources.Messages.FullNameRequired)
                     err = True
                 End If
                 ' The pattern is anchored, so the whole trimmed field must be one address.
@@ -168,7 +168,7 @@ Public Class FrmActivate
     Private Sub TxtFIO_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtFIO.Validated
         ' Uses the same rule as the Forward check. An empty string clears the mark.
         If Len(TxtFIO.Text) < 3 Then
-            ErrorProvider1.SetError(TxtFIO, My.Resources.Messages.FullNameRequared)
+            ErrorProvider1.SetError(TxtFIO, My.Resources.Messages.FullNameRequired)
         Else
             ErrorProvider1.SetError(TxtFIO, "")
         End If

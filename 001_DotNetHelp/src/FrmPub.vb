@@ -367,7 +367,7 @@ Public Class FrmPub
 
                     State.SetState("downloads", Messages.Down_Updating, Messages.Down_Finished, UpdateState.msgType.Update, UpdateState.State.finished)
                 Catch ex As Exception
-                    State.SetState("downloads", Messages.Down_Updating, Messages.Dows_BadRequest, UpdateState.msgType.Errors, UpdateState.State.haserror)
+                    State.SetState("downloads", Messages.Down_Updating, Messages.Down_BadRequest, UpdateState.msgType.Errors, UpdateState.State.haserror)
                 End Try
             Else
                 State.SetState("downloads", Messages.Down_Updating, Messages.Down_UpdatingFailed, UpdateState.msgType.Errors, UpdateState.State.haserror)

@@ -88,9 +88,9 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property Dows_BadRequest() As String
+        Friend ReadOnly Property Down_BadRequest() As String
             Get
-                Return ResourceManager.GetString("Dows_BadRequest", resourceCulture)
+                Return ResourceManager.GetString("Down_BadRequest", resourceCulture)
             End Get
         End Property
 
@@ -130,9 +130,9 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property FullNameRequared() As String
+        Friend ReadOnly Property FullNameRequired() As String
             Get
-                Return ResourceManager.GetString("FullNameRequared", resourceCulture)
+                Return ResourceManager.GetString("FullNameRequired", resourceCulture)
             End Get
         End Property
 
@@ -190,9 +190,9 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property RegistredUser() As String
+        Friend ReadOnly Property RegisteredUser() As String
             Get
-                Return ResourceManager.GetString("RegistredUser", resourceCulture)
+                Return ResourceManager.GetString("RegisteredUser", resourceCulture)
             End Get
         End Property
 
