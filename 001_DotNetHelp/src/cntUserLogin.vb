@@ -31,9 +31,9 @@ Public Class cntUserLogin
         If Me.InvokeRequired Then
             Me.Invoke(New AsyncCallback(AddressOf AuthCallback), New Object() {r})
         Else
-            Dim prxy As dotNetHelpService.dotNetHelpService = DirectCast(r.AsyncState, dotNetHelpService.dotNetHelpService)
+            Dim proxy As dotNetHelpService.dotNetHelpService = DirectCast(r.AsyncState, dotNetHelpService.dotNetHelpService)
             Try
-                Dim res As dotNetHelpService.AuthorizateResult = prxy.EndAuthorizate(r)
+                Dim res As dotNetHelpService.AuthorizateResult = proxy.EndAuthorizate(r)
                 checkResult(res)
                 AuthorizateOK(res.userGuid)
             Catch ex As Exception
@@ -91,8 +91,8 @@ Public Class cntUserLogin
             Me.Invoke(New AsyncCallback(AddressOf NewUserCallback), New Object() {r})
         Else
             Try
-                Dim prxy As dotNetHelpService.dotNetHelpService = r.AsyncState
-                Dim res As dotNetHelpService.AuthorizateResult = prxy.EndRegUser(r)
+                Dim proxy As dotNetHelpService.dotNetHelpService = r.AsyncState
+                Dim res As dotNetHelpService.AuthorizateResult = proxy.EndRegUser(r)
                 checkResult(res)
                 AuthorizateOK(res.userGuid)
             Catch ex As Exception
