@@ -720,10 +720,10 @@ Public Class FrmMain
                 FrmSelectDoc.Dispose()
                 FrmSelectDoc = Nothing
             Case "RemoveSubDoc"
-                Dim newItem As TelvoVan.DotNetHelp.DSLocal.DocumentsRow = GetDocument(Me.LBSubDocs.SelectedValue)
-                If Not newItem Is Nothing Then
-                    newItem.SetParentIDNull()
-                    newItem.AllowPUB = True
+                Dim subDoc As TelvoVan.DotNetHelp.DSLocal.DocumentsRow = GetDocument(Me.LBSubDocs.SelectedValue)
+                If Not subDoc Is Nothing Then
+                    subDoc.SetParentIDNull()
+                    subDoc.AllowPUB = True
                 End If
             Case "AddKeyword"
                 Dim frm As New FrmKeyword("", "")
@@ -736,12 +736,12 @@ Public Class FrmMain
                 ' Changes are saved even when the dialog is cancelled.
                 SaveChanges()
             Case "RemoveKeyword"
-                Dim newItem As TelvoVan.DotNetHelp.DSLocal.KeywordsRow = DSLocal.Keywords.FindByID(Me.LBKeywords.SelectedValue)
+                Dim KW As TelvoVan.DotNetHelp.DSLocal.KeywordsRow = DSLocal.Keywords.FindByID(Me.LBKeywords.SelectedValue)
                 ' This is a soft delete. BSKeywords hides the row, and AllowPUB sends the deletion
                 ' on publish.
-                If Not newItem Is Nothing Then
-                    newItem.Deleted = True
-                    newItem.AllowPUB = True
+                If Not KW Is Nothing Then
+                    KW.Deleted = True
+                    KW.AllowPUB = True
                     SaveChanges()
                 End If
             Case "EditKeyword"
