@@ -113,7 +113,7 @@ Public Module Common
   Function GetCommonImageList() As ImageList
     ' Created on first use and shared after that.
     If _IL Is Nothing Then
-      _IL = New Component1().ILContent
+      _IL = New ContentImages().ILContent
     End If
     Return _IL
   End Function

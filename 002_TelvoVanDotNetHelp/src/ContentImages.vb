@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Public Class Component1
+Public Class ContentImages
   Inherits System.ComponentModel.Component
 
   <System.Diagnostics.DebuggerNonUserCode()> _
@@ -30,7 +30,7 @@ Public Class Component1
   <System.Diagnostics.DebuggerStepThrough()> _
   Private Sub InitializeComponent()
     Me.components = New System.ComponentModel.Container
-    Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Component1))
+    Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ContentImages))
     Me.ILContent = New System.Windows.Forms.ImageList(Me.components)
     '
     'ILContent
