@@ -35,22 +35,22 @@ Public Module Common
     Else
       ' Base offsets into the shared image list. P adds 0, 1 for AllowPub or 2 for Delete, with
       ' Delete winning, so results run from 2 to 9.
-      Dim Online = 5
-      Dim Local = 2
-      Dim Group = 8
+      Dim Own = 5
+      Dim Other = 2
+      Dim Unpub = 8
       If AllowPub Then P = 1
       If Delete Then P = 2
       If WasPubed Then
         ' Author match ignores case and counts only when the stored sign-in flag is also set.
         If String.Compare(PubAuthor, UserName, True) = 0 And isAuth Then
-          Return Online + P
+          Return Own + P
         Else
-          Return Local + P
+          Return Other + P
         End If
       Else
-        ' Unpublished deleted items fall back to Group, so AllowPub alone gives 9 and Delete gives
+        ' Unpublished deleted items fall back to Unpub, so AllowPub alone gives 9 and Delete gives
         ' 8.
-        Return IIf(P < 2, Group + P, Group)
+        Return IIf(P < 2, Unpub + P, Unpub)
       End If
     End If
 
